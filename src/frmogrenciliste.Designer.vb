@@ -1,0 +1,250 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmogrenciliste
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmogrenciliste))
+        Me.DataGridView3 = New System.Windows.Forms.DataGridView
+        Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.Column18 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn8 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.btnyazdir = New System.Windows.Forms.Button
+        Me.btnkapat = New System.Windows.Forms.Button
+        Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument
+        Me.PrintPreviewDialog1 = New System.Windows.Forms.PrintPreviewDialog
+        Me.txtadisoyadi = New System.Windows.Forms.TextBox
+        Me.txtsinifi = New System.Windows.Forms.TextBox
+        Me.txttel = New System.Windows.Forms.TextBox
+        Me.txtvelisi = New System.Windows.Forms.TextBox
+        Me.txtvelitel = New System.Windows.Forms.TextBox
+        CType(Me.DataGridView3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'DataGridView3
+        '
+        Me.DataGridView3.AllowUserToAddRows = False
+        Me.DataGridView3.AllowUserToDeleteRows = False
+        Me.DataGridView3.BackgroundColor = System.Drawing.Color.BurlyWood
+        Me.DataGridView3.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView3.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column3, Me.DataGridViewTextBoxColumn6, Me.Column18, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn8, Me.Column2})
+        Me.DataGridView3.Location = New System.Drawing.Point(1, 2)
+        Me.DataGridView3.MultiSelect = False
+        Me.DataGridView3.Name = "DataGridView3"
+        Me.DataGridView3.ReadOnly = True
+        Me.DataGridView3.RowHeadersVisible = False
+        Me.DataGridView3.RowTemplate.Height = 20
+        Me.DataGridView3.RowTemplate.ReadOnly = True
+        Me.DataGridView3.RowTemplate.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.DataGridView3.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.DataGridView3.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DataGridView3.Size = New System.Drawing.Size(563, 404)
+        Me.DataGridView3.TabIndex = 32
+        '
+        'Column1
+        '
+        Me.Column1.HeaderText = "id"
+        Me.Column1.Name = "Column1"
+        Me.Column1.ReadOnly = True
+        Me.Column1.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.Column1.Visible = False
+        '
+        'Column3
+        '
+        DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        Me.Column3.DefaultCellStyle = DataGridViewCellStyle1
+        Me.Column3.HeaderText = "Sr"
+        Me.Column3.Name = "Column3"
+        Me.Column3.ReadOnly = True
+        Me.Column3.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.Column3.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.Column3.Width = 30
+        '
+        'DataGridViewTextBoxColumn6
+        '
+        Me.DataGridViewTextBoxColumn6.HeaderText = "Adı Soyadı"
+        Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
+        Me.DataGridViewTextBoxColumn6.ReadOnly = True
+        Me.DataGridViewTextBoxColumn6.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.DataGridViewTextBoxColumn6.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.DataGridViewTextBoxColumn6.Width = 130
+        '
+        'Column18
+        '
+        Me.Column18.HeaderText = "Sınıfı"
+        Me.Column18.Name = "Column18"
+        Me.Column18.ReadOnly = True
+        Me.Column18.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.Column18.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.Column18.Width = 85
+        '
+        'DataGridViewTextBoxColumn2
+        '
+        Me.DataGridViewTextBoxColumn2.HeaderText = "Telefonu"
+        Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
+        Me.DataGridViewTextBoxColumn2.ReadOnly = True
+        Me.DataGridViewTextBoxColumn2.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.DataGridViewTextBoxColumn2.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'DataGridViewTextBoxColumn8
+        '
+        Me.DataGridViewTextBoxColumn8.HeaderText = "Velisi"
+        Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
+        Me.DataGridViewTextBoxColumn8.ReadOnly = True
+        Me.DataGridViewTextBoxColumn8.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.DataGridViewTextBoxColumn8.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'Column2
+        '
+        Me.Column2.HeaderText = "Veli Telefonu"
+        Me.Column2.Name = "Column2"
+        Me.Column2.ReadOnly = True
+        Me.Column2.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.Column2.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'btnyazdir
+        '
+        Me.btnyazdir.BackColor = System.Drawing.Color.PeachPuff
+        Me.btnyazdir.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnyazdir.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnyazdir.Image = My.Resources.Resources.print_32x32
+        Me.btnyazdir.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.btnyazdir.Location = New System.Drawing.Point(570, 2)
+        Me.btnyazdir.Name = "btnyazdir"
+        Me.btnyazdir.Size = New System.Drawing.Size(86, 70)
+        Me.btnyazdir.TabIndex = 44
+        Me.btnyazdir.Text = "LİSTEYİ YAZDIR"
+        Me.btnyazdir.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.btnyazdir.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.btnyazdir.UseVisualStyleBackColor = False
+        '
+        'btnkapat
+        '
+        Me.btnkapat.BackColor = System.Drawing.Color.PeachPuff
+        Me.btnkapat.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnkapat.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnkapat.Image = My.Resources.Resources.flag_32x32
+        Me.btnkapat.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.btnkapat.Location = New System.Drawing.Point(570, 373)
+        Me.btnkapat.Name = "btnkapat"
+        Me.btnkapat.Size = New System.Drawing.Size(86, 57)
+        Me.btnkapat.TabIndex = 43
+        Me.btnkapat.Text = "KAPAT"
+        Me.btnkapat.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.btnkapat.UseVisualStyleBackColor = False
+        '
+        'PrintDocument1
+        '
+        '
+        'PrintPreviewDialog1
+        '
+        Me.PrintPreviewDialog1.AutoScrollMargin = New System.Drawing.Size(0, 0)
+        Me.PrintPreviewDialog1.AutoScrollMinSize = New System.Drawing.Size(0, 0)
+        Me.PrintPreviewDialog1.ClientSize = New System.Drawing.Size(400, 300)
+        Me.PrintPreviewDialog1.Enabled = True
+        Me.PrintPreviewDialog1.Icon = CType(resources.GetObject("PrintPreviewDialog1.Icon"), System.Drawing.Icon)
+        Me.PrintPreviewDialog1.Name = "PrintPreviewDialog1"
+        Me.PrintPreviewDialog1.Visible = False
+        '
+        'txtadisoyadi
+        '
+        Me.txtadisoyadi.Location = New System.Drawing.Point(1, 410)
+        Me.txtadisoyadi.Name = "txtadisoyadi"
+        Me.txtadisoyadi.Size = New System.Drawing.Size(158, 20)
+        Me.txtadisoyadi.TabIndex = 45
+        '
+        'txtsinifi
+        '
+        Me.txtsinifi.Location = New System.Drawing.Point(165, 410)
+        Me.txtsinifi.Name = "txtsinifi"
+        Me.txtsinifi.Size = New System.Drawing.Size(78, 20)
+        Me.txtsinifi.TabIndex = 46
+        '
+        'txttel
+        '
+        Me.txttel.Location = New System.Drawing.Point(249, 410)
+        Me.txttel.Name = "txttel"
+        Me.txttel.Size = New System.Drawing.Size(97, 20)
+        Me.txttel.TabIndex = 47
+        '
+        'txtvelisi
+        '
+        Me.txtvelisi.Location = New System.Drawing.Point(352, 410)
+        Me.txtvelisi.Name = "txtvelisi"
+        Me.txtvelisi.Size = New System.Drawing.Size(94, 20)
+        Me.txtvelisi.TabIndex = 48
+        '
+        'txtvelitel
+        '
+        Me.txtvelitel.Location = New System.Drawing.Point(452, 410)
+        Me.txtvelitel.Name = "txtvelitel"
+        Me.txtvelitel.Size = New System.Drawing.Size(112, 20)
+        Me.txtvelitel.TabIndex = 49
+        '
+        'frmogrenciliste
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.DarkTurquoise
+        Me.ClientSize = New System.Drawing.Size(663, 436)
+        Me.Controls.Add(Me.txtvelitel)
+        Me.Controls.Add(Me.txtvelisi)
+        Me.Controls.Add(Me.txttel)
+        Me.Controls.Add(Me.txtsinifi)
+        Me.Controls.Add(Me.txtadisoyadi)
+        Me.Controls.Add(Me.btnyazdir)
+        Me.Controls.Add(Me.btnkapat)
+        Me.Controls.Add(Me.DataGridView3)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmogrenciliste"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Öğrenci Listesi"
+        CType(Me.DataGridView3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents DataGridView3 As System.Windows.Forms.DataGridView
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents btnyazdir As System.Windows.Forms.Button
+    Friend WithEvents btnkapat As System.Windows.Forms.Button
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents txtadisoyadi As System.Windows.Forms.TextBox
+    Friend WithEvents txtsinifi As System.Windows.Forms.TextBox
+    Friend WithEvents txttel As System.Windows.Forms.TextBox
+    Friend WithEvents txtvelisi As System.Windows.Forms.TextBox
+    Friend WithEvents txtvelitel As System.Windows.Forms.TextBox
+End Class
