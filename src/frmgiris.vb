@@ -15,7 +15,7 @@ Public Class frmgiris
 
     Dim cpuno As String = ""
 
-    Private Function cpuid() As String
+    Friend Function cpuid() As String
         ' cpuid veri tipinde bir fonksiyon oluştur.
         Dim sURL As String = "." ' server adı
         Dim moc As Object = GetObject("winmgmts:{impersonationLevel=impersonate}!\\" & sURL & "\root\cimv2").ExecQuery("Select * from Win32_processor")
