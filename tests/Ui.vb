@@ -1,0 +1,89 @@
+Imports System.Collections.Concurrent
+Imports System.IO
+Imports System.Reflection
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+Imports App = Özel_Ders_Takip_Büro.My.MyProject
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs each test on the one UI thread (My.Forms keeps its default forms per thread), in a folder
+''' of its own with a fresh data.mdb, and answers the program's message boxes from a timer.
+''' </summary>
+Public Module Ui
+    Private ReadOnly Work As New BlockingCollection(Of Action)
+    Private ReadOnly Template As String = Path.GetDirectoryName(GetType(Ui).Assembly.Location)
+    Private Answerer As System.Windows.Forms.Timer
+    ''' <summary>"CAPTION: text" of each message box shown, in order.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The buttons to press in the next message boxes; the first button when empty.</summary>
+    Public ReadOnly Answers As New Queue(Of DialogResult)
+
+    Sub New()
+        Dim thread As New Thread(Sub()
+                                     Answerer = New System.Windows.Forms.Timer With {.Interval = 100}
+                                     AddHandler Answerer.Tick, AddressOf Answer
+                                     Answerer.Start()
+                                     For Each job In Work.GetConsumingEnumerable()
+                                         job()
+                                     Next
+                                 End Sub)
+        thread.IsBackground = True
+        thread.SetApartmentState(ApartmentState.STA)
+        thread.Start()
+    End Sub
+
+    Public Sub Run(ByVal body As Action)
+        Dim failure As ExceptionDispatchInfo = Nothing
+        Using done As New ManualResetEventSlim
+            Work.Add(Sub()
+                         Try
+                             Dim folder = Path.Combine(Path.GetTempPath(), "odtb-" & Guid.NewGuid().ToString("N"))
+                             Directory.CreateDirectory(folder)
+                             File.Copy(Path.Combine(Template, "data.mdb"), Path.Combine(folder, "data.mdb"))
+                             File.Copy(Path.Combine(Template, "logo.png"), Path.Combine(folder, "logo.png"))
+                             Environment.CurrentDirectory = folder
+                             Messages.Clear()
+                             Answers.Clear()
+                             body()
+                         Catch ex As Exception
+                             failure = ExceptionDispatchInfo.Capture(ex)
+                         Finally
+                             For Each form In Application.OpenForms.Cast(Of Form).ToList()
+                                 form.Dispose()
+                             Next
+                             ' Drops every default form, so the next test starts from new ones.
+                             For Each p In GetType(App.MyForms).GetProperties()
+                                 If GetType(Form).IsAssignableFrom(p.PropertyType) Then p.SetValue(App.Forms, Nothing)
+                             Next
+                             done.Set()
+                         End Try
+                     End Sub)
+            done.Wait()
+        End Using
+        If failure IsNot Nothing Then failure.Throw()
+    End Sub
+
+    Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
+        For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+            Dim text = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            Messages.Add(box.Text & ": " & CStr(text.GetValue(box)))
+            Dim buttons = AllControls(box).OfType(Of Button)().ToList()
+            Dim wanted = If(Answers.Count > 0, Answers.Dequeue(), buttons(0).DialogResult)
+            buttons.First(Function(b) b.DialogResult = wanted).PerformClick()
+        Next
+    End Sub
+
+    Public Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    ''' <summary>Logs in through the login form as a user does.</summary>
+    Public Sub Login(ByVal user As String, ByVal password As String)
+        App.Forms.frmgiris.Show()
+        App.Forms.frmgiris.txtkuladi.Text = user
+        App.Forms.frmgiris.txtkulsifre.Text = password
+        App.Forms.frmgiris.btngiris.PerformClick()
+    End Sub
+End Module
