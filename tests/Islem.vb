@@ -45,6 +45,13 @@ Public Module Islem
         Return f.lblogrencino.Text
     End Function
 
+    ''' <summary>Picks a student in the search pane beside Öğrenci İşlemleri.</summary>
+    Public Sub Sec(ByVal ad As String)
+        If Not App.Forms.frmogrenciara.Visible Then App.Forms.frmogrenci.btnara.PerformClick()
+        App.Forms.frmogrenciara.txtara.Text = ad
+        Tikla(App.Forms.frmogrenciara.DataGridView2, 0, cift:=True)
+    End Sub
+
     ''' <summary>Adds a planned lesson to the student open in Öğrenci İşlemleri.</summary>
     Public Sub PlanliDers(ByVal ders As String, ByVal ogretmen As String, ByVal ucret As String, ByVal ogretmene As String)
         Dim f = App.Forms.frmogrenci

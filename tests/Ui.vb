@@ -66,12 +66,15 @@ Public Module Ui
     End Sub
 
     Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
-        For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+        For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso Not f.IsDisposed).ToList()
             Dim text = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             Messages.Add(box.Text & ": " & CStr(text.GetValue(box)))
             Dim buttons = AllControls(box).OfType(Of Button)().ToList()
-            Dim wanted = If(Answers.Count > 0, Answers.Dequeue(), buttons(0).DialogResult)
-            buttons.First(Function(b) b.DialogResult = wanted).PerformClick()
+            ' Mono's message box buttons carry no DialogResult: they are told apart by their text.
+            Dim wanted = If(Answers.Count > 0, Answers.Dequeue().ToString(), buttons(0).Text)
+            Dim button = buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = wanted)
+            If button Is Nothing Then Messages.Add("no button " & wanted) : button = buttons(0)
+            button.PerformClick()
         Next
     End Sub
 
@@ -86,4 +89,28 @@ Public Module Ui
         App.Forms.frmgiris.txtkulsifre.Text = password
         App.Forms.frmgiris.btngiris.PerformClick()
     End Sub
+End Module
+
+Public Module Veri
+    ''' <summary>The rows of a query on the test's data.mdb, each row's cells joined with "|".</summary>
+    Public Function Satirlar(ByVal sql As String) As List(Of String)
+        Dim sonuc As New List(Of String)
+        Using conn As New Mono.Data.Sqlite.SqliteConnection("Data Source=data.mdb")
+            conn.Open()
+            Using cmd = conn.CreateCommand()
+                cmd.CommandText = sql
+                Using dr = cmd.ExecuteReader()
+                    While dr.Read()
+                        sonuc.Add(String.Join("|", Enumerable.Range(0, dr.FieldCount).Select(Function(i) dr.GetValue(i).ToString())))
+                    End While
+                End Using
+            End Using
+        End Using
+        Return sonuc
+    End Function
+
+    ''' <summary>The visible cells of a grid's visible rows, each row's cells joined with "|".</summary>
+    Public Function Gorunen(ByVal grid As DataGridView) As List(Of String)
+        Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) r.Visible).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Where(Function(c) c.OwningColumn.Visible).Select(Function(c) c.Value & ""))).ToList()
+    End Function
 End Module
