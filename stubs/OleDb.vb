@@ -17,6 +17,7 @@ Namespace System.Data.OleDb
         Shared Sub New()
             SqliteFunction.RegisterFunction(GetType(ValFunction))
             SqliteFunction.RegisterFunction(GetType(DateValueFunction))
+            SqliteFunction.RegisterFunction(GetType(TextCollation))
         End Sub
 
         Public Sub Open()
@@ -182,6 +183,16 @@ Namespace System.Data.OleDb
         Public Overrides Function Invoke(ByVal args() As Object) As Object
             If args(0) Is DBNull.Value Then Return DBNull.Value
             Return DateAndTime.DateValue(CStr(args(0))).Ticks
+        End Function
+    End Class
+
+    ' Jet compares and sorts text by the current culture, ignoring case: data.sql gives the text
+    ' columns NOCASE, which this replaces.
+    <SqliteFunction(Name:="NOCASE", FuncType:=FunctionType.Collation)>
+    Public Class TextCollation
+        Inherits SqliteFunction
+        Public Overrides Function Compare(ByVal param1 As String, ByVal param2 As String) As Integer
+            Return String.Compare(param1, param2, CultureInfo.CurrentCulture, CompareOptions.IgnoreCase)
         End Function
     End Class
 

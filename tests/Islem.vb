@@ -71,6 +71,14 @@ Public Module Islem
         f.btnodeme.PerformClick()
     End Sub
 
+    ''' <summary>Pays the teacher open in Öğretmen İşlemleri.</summary>
+    Public Sub OgretmenOdeme(ByVal tutar As String)
+        Dim f = App.Forms.frmogretmen
+        f.TabControl1.SelectedIndex = 1
+        f.txtodemetutari.Text = tutar
+        f.btnodeme.PerformClick()
+    End Sub
+
     ''' <summary>Records a lesson in Etüt Ekleme: student, lesson, teacher and hours.</summary>
     Public Sub Etut(ByVal ogrenci As String, ByVal ders As String, ByVal saat As String)
         App.Forms.Form1.DersEklemeToolStripMenuItem.PerformClick()
