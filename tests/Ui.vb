@@ -19,6 +19,8 @@ Public Module Ui
     Public ReadOnly Messages As New List(Of String)
     ''' <summary>The buttons to press in the next message boxes; the first button when empty.</summary>
     Public ReadOnly Answers As New Queue(Of DialogResult)
+    ''' <summary>The file that the next file dialog picks.</summary>
+    Public Dosya As String
 
     Sub New()
         Dim thread As New Thread(Sub()
@@ -46,6 +48,7 @@ Public Module Ui
                              Environment.CurrentDirectory = folder
                              Messages.Clear()
                              Answers.Clear()
+                             Dosya = Nothing
                              body()
                          Catch ex As Exception
                              failure = ExceptionDispatchInfo.Capture(ex)
@@ -66,6 +69,10 @@ Public Module Ui
     End Sub
 
     Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
+        For Each dialog In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "DialogForm" AndAlso f.Visible).ToList()
+            AllControls(dialog).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Dosya
+            AllControls(dialog).OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
+        Next
         For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso Not f.IsDisposed).ToList()
             Dim text = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             Messages.Add(box.Text & ": " & CStr(text.GetValue(box)))
