@@ -69,6 +69,13 @@ Public Module Ui
     End Sub
 
     Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
+        ' A print preview is closed once it has made its pages, and their count is noted.
+        For Each preview In Application.OpenForms.OfType(Of PrintPreviewDialog)().Where(Function(f) f.Visible).ToList()
+            Dim pages = CType(GetType(PrintPreviewControl).GetField("page_infos", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(preview.PrintPreviewControl), Array)
+            If pages Is Nothing Then Continue For
+            Messages.Add("ÖNİZLEME: " & pages.Length & " sayfa")
+            preview.Close()
+        Next
         For Each dialog In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "DialogForm" AndAlso f.Visible).ToList()
             AllControls(dialog).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Dosya
             AllControls(dialog).OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
@@ -115,6 +122,16 @@ Public Module Veri
         End Using
         Return sonuc
     End Function
+
+    Public Sub Calistir(ByVal sql As String)
+        Using conn As New Mono.Data.Sqlite.SqliteConnection("Data Source=data.mdb")
+            conn.Open()
+            Using cmd = conn.CreateCommand()
+                cmd.CommandText = sql
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
 
     ''' <summary>The visible cells of a grid's visible rows, each row's cells joined with "|".</summary>
     Public Function Gorunen(ByVal grid As DataGridView) As List(Of String)
