@@ -76,9 +76,13 @@ Public Module Ui
             Messages.Add("ÖNİZLEME: " & pages.Length & " sayfa")
             preview.Close()
         Next
-        For Each dialog In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "DialogForm" AndAlso f.Visible).ToList()
+        ' A file dialog gets the file name typed in and its Open button pressed, once the timer's
+        ' tick is over.
+        For Each dialog In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "DialogForm" AndAlso f.Visible AndAlso f.Tag Is Nothing).ToList()
+            dialog.Tag = Dosya
             AllControls(dialog).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Dosya
-            AllControls(dialog).OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
+            Dim open = AllControls(dialog).OfType(Of Button).First(Function(b) b.Text = "Open")
+            dialog.BeginInvoke(New Action(AddressOf open.PerformClick))
         Next
         For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso Not f.IsDisposed).ToList()
             Dim text = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
