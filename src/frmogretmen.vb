@@ -279,10 +279,12 @@ Public Class frmogretmen
     End Sub
 
     Private Sub ÖğrenciEkleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÖğrenciEkleToolStripMenuItem.Click
+        frmogrenciekleme.MdiParent = Form1
         frmogrenciekleme.Show()
     End Sub
 
     Private Sub AçıklamaEkleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AçıklamaEkleToolStripMenuItem.Click
+        frmaciklamaekle.MdiParent = Form1
         frmaciklamaekle.Show()
     End Sub
 End Class
