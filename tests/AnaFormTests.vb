@@ -47,4 +47,22 @@ Public Class AnaFormTests
                    Assert.False(App.Forms.Form1.Visible)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ExitAsksFirst_AndTheLicenceMenuOpensTheLicenceForm()
+        Ui.Run(Sub()
+                   Ui.Login("deneme", "deneme")
+                   Dim f = App.Forms.Form1
+                   f.LisansToolStripMenuItem.PerformClick()
+                   Assert.True(App.Forms.frmlisans.Visible)
+                   Assert.Same(f, App.Forms.frmlisans.MdiParent)
+                   Ui.Answers.Enqueue(DialogResult.No)
+                   f.ÇIKIŞToolStripMenuItem.PerformClick()
+                   Assert.True(f.Visible)
+                   Ui.Answers.Enqueue(DialogResult.Yes)
+                   f.ÇIKIŞToolStripMenuItem.PerformClick()
+                   Assert.False(f.Visible)
+                   Assert.Equal(2, Ui.Messages.Where(Function(m) m = "ÇIKIŞ: Programdan çıkmak istediğinizden emin misiniz?").Count())
+               End Sub)
+    End Sub
 End Class
