@@ -59,7 +59,6 @@ Public Class frmogretmen
                 hucre.Value = ""
             Next
         Next
-        boya()
         DataGridView3.Rows.Clear()
         DataGridView4.Rows.Clear()
         txttoplam.Text = ""
@@ -97,13 +96,17 @@ Public Class frmogretmen
     Public Sub boya()
         For Each satir As DataGridViewRow In DataGridView1.Rows
             For Each hucre As DataGridViewCell In satir.Cells
-                If hucre.Value & "" = "" Then
-                    hucre.Style.BackColor = Color.White
-                Else
-                    hucre.Style.BackColor = Color.LightGreen
-                End If
+                hucreboya(hucre)
             Next
         Next
+    End Sub
+
+    Private Sub hucreboya(ByVal hucre As DataGridViewCell)
+        If hucre.Value & "" = "" Then
+            hucre.Style.BackColor = Color.White
+        Else
+            hucre.Style.BackColor = Color.LightGreen
+        End If
     End Sub
 
     Public Sub verilendersler()
@@ -275,7 +278,8 @@ Public Class frmogretmen
     End Sub
 
     Private Sub DataGridView1_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged
-        boya()
+        ' A cell filled through frmogrenciekleme or frmaciklamaekle takes its colour at once.
+        If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then hucreboya(DataGridView1.Rows(e.RowIndex).Cells(e.ColumnIndex))
     End Sub
 
     Private Sub ÖğrenciEkleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÖğrenciEkleToolStripMenuItem.Click
