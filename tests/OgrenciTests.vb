@@ -7,6 +7,9 @@ Public Class OgrenciTests
                    Ui.Login("deneme", "deneme")
                    Assert.Equal("1", Ogrenci("ALİ", "YILMAZ", "9.SINIF"))
                    Assert.Equal("2", Ogrenci("AYŞE", "DEMİR", "10.SINIF"))
+                   ' Each of the form's buttons can be clicked: its centre lies in the client area.
+                   Dim f = App.Forms.frmogrenci
+                   Assert.All(f.Controls.OfType(Of Button), Sub(b) Assert.True(f.ClientRectangle.Contains(b.Left + b.Width \ 2, b.Top + b.Height \ 2), b.Name))
                    Assert.Equal({"3"}, Satirlar("select alnnumara from tblayar"))
                    Assert.Equal("", Ogrenci("CAN", "ÖZ", ""))
                    Assert.Equal({"HATA!: ADI, SOYADI ve SINIFI alanları boş bırakılamaz."}, Ui.Messages)
