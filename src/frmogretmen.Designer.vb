@@ -407,6 +407,7 @@ Partial Class frmogretmen
         '
         'btnodeme
         '
+        Me.btnodeme.Enabled = False
         Me.btnodeme.Location = New System.Drawing.Point(210, 5)
         Me.btnodeme.Name = "btnodeme"
         Me.btnodeme.Size = New System.Drawing.Size(100, 41)

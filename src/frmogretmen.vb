@@ -266,6 +266,24 @@ Public Class frmogretmen
         btnodeme.Enabled = lblogretmenid.Text <> ""
     End Sub
 
+    Private Sub ad_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtadi.KeyPress, txtsoyadi.KeyPress
+        ' Typed as upper case in the current culture (Turkish "i" becomes "İ"), as in frmogrenci.
+        If Char.IsLower(e.KeyChar) Then
+            CType(sender, TextBox).SelectedText = Char.ToUpper(e.KeyChar)
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub txttelefonu_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txttelefonu.KeyPress
+        ' Digits and backspace (8) only.
+        If Asc(e.KeyChar) <> 8 And Not Char.IsDigit(e.KeyChar) Then e.Handled = True
+    End Sub
+
+    Private Sub txtodemetutari_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtodemetutari.KeyPress
+        ' Digits, backspace (8) and the decimal comma (44) only.
+        If Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 44 And Not Char.IsDigit(e.KeyChar) Then e.Handled = True
+    End Sub
+
     Private Sub bilgi_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtadi.TextChanged, txtsoyadi.TextChanged, txttelefonu.TextChanged, cmbbransi.TextChanged
         btnkaydet.Enabled = True
     End Sub

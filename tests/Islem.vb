@@ -14,6 +14,14 @@ Public Module Islem
         GetType(DataGridView).GetMethod(If(cift, "OnCellDoubleClick", "OnCellClick"), BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {args})
     End Sub
 
+    ''' <summary>Types into a box key by key, each key reaching it as the keyboard's WM_CHAR.</summary>
+    Public Sub Yaz(ByVal kutu As Control, ByVal metin As String)
+        For Each c In metin
+            Dim m = Message.Create(kutu.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)
+            GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kutu, {m})
+        Next
+    End Sub
+
     ''' <summary>Saves a teacher in Öğretmen İşlemleri; cells are (period, day, text).</summary>
     Public Function Ogretmen(ByVal adi As String, ByVal soyadi As String, ByVal brans As String, ParamArray hucreler() As Object) As String
         App.Forms.Form1.ÖğretmenİşlemleriToolStripMenuItem.PerformClick()
