@@ -35,6 +35,8 @@ Public Class frmsonetutler
     End Sub
 
     Private Sub frmsonetutler_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Each opening makes a new form, so the teacher user's login (which hides Kasa) is asked again.
+        SeçiliDersiSilToolStripMenuItem.Visible = Form1.KasaToolStripMenuItem.Available
         conn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='data.mdb';Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
         dersgetir()
     End Sub

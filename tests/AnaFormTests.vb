@@ -36,6 +36,9 @@ Public Class AnaFormTests
                    Assert.True(f.DersEklemeToolStripMenuItem.Visible)
                    f.SonEklenenDerslerToolStripMenuItem.PerformClick()
                    Assert.False(App.Forms.frmsonetutler.SeçiliDersiSilToolStripMenuItem.Available)
+                   App.Forms.frmsonetutler.Close()
+                   f.SonEklenenDerslerToolStripMenuItem.PerformClick()
+                   Assert.False(App.Forms.frmsonetutler.SeçiliDersiSilToolStripMenuItem.Available)
                End Sub)
     End Sub
 

@@ -53,6 +53,7 @@ Public Class ParaTests
                    f1.SonEklenenDerslerToolStripMenuItem.PerformClick()
                    Dim dersler = App.Forms.frmsonetutler.DataGridView3
                    Assert.Equal(2, dersler.RowCount)
+                   Assert.True(App.Forms.frmsonetutler.SeçiliDersiSilToolStripMenuItem.Available)
                    dersler.CurrentCell = dersler.Rows(0).Cells(1)
                    Ui.Answers.Enqueue(DialogResult.No)
                    App.Forms.frmsonetutler.SeçiliDersiSilToolStripMenuItem.PerformClick()
