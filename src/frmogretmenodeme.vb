@@ -172,7 +172,7 @@ Public Class frmogretmenodeme
         ust = ust + 165
 
         wpic += yukseklik
-        Dim gelir2 As Integer = 0
+        Dim gelir2 As Double = 0
         Dim sayac4 As Integer
         For sayac4 = dgsatirno To DataGridView3.RowCount - 1
             ' Hidden zero-balance rows are still in the grid and in RowCount, so they are skipped

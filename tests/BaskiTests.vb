@@ -7,6 +7,25 @@ Public Class BaskiTests
         Return Ui.Messages.Last(Function(m) m.StartsWith("ÖNİZLEME"))
     End Function
 
+    ''' <summary>
+    ''' Whether the last preview's first page shows the text as the program draws it (centred in the
+    ''' rectangle, in page hundredths of an inch): the same pixels inside the rectangle.
+    ''' </summary>
+    Private Shared Function Basili(ByVal metin As String, ByVal yazi As Font, ByVal alan As Rectangle) As Boolean
+        Dim ornek As New Printing.PrintDocument With {.PrintController = New Printing.PreviewPrintController}
+        AddHandler ornek.PrintPage, Sub(s, e) e.Graphics.DrawString(metin, yazi, Brushes.Black, alan, New StringFormat With {.Alignment = StringAlignment.Center})
+        ornek.Print()
+        Dim beklenen As New Bitmap(CType(ornek.PrintController, Printing.PreviewPrintController).GetPreviewPageInfo()(0).Image)
+        Dim sayfa = Ui.Sayfalar(0)
+        Dim olcek = sayfa.Width / ornek.DefaultPageSettings.PaperSize.Width
+        For x = CInt((alan.Left + 1) * olcek) To CInt((alan.Right - 1) * olcek)
+            For y = CInt((alan.Top + 1) * olcek) To CInt((alan.Bottom - 1) * olcek)
+                If sayfa.GetPixel(x, y) <> beklenen.GetPixel(x, y) Then Return False
+            Next
+        Next
+        Return True
+    End Function
+
     <Fact>
     Public Sub StudentFormAndLessonsPrint_TheLessonsOnAsManyPagesAsTheyNeed()
         Ui.Run(Sub()
@@ -53,10 +72,13 @@ Public Class BaskiTests
                    Ogretmen("AHMET", "KAYA", "MATEMATİK")
                    Ogrenci("ALİ", "YILMAZ", "9.SINIF")
                    PlanliDers("MATEMATİK", "AHMET KAYA", "40", "25")
-                   Etut("ALİ", "MATEMATİK", "1 SAAT")
+                   Etut("ALİ", "MATEMATİK", "1,5 SAAT")
                    App.Forms.Form1.ÖğretmenVerecekListesiToolStripMenuItem.PerformClick()
                    App.Forms.frmogretmenodeme.btnyazdir.PerformClick()
                    Assert.Equal("ÖNİZLEME: 1 sayfa", Onizleme())
+                   ' The total under the one row, in the Ödenecek column.
+                   Dim toplam As New Rectangle(570, 70 + 2 * 18, 165, 18)
+                   Assert.True(Basili("37,5 TL", New Font("Arial", 10, FontStyle.Bold), toplam))
                    Calistir(Sayilar & "insert into tblkasa (alntarih,alnislemtipi,alntutar,alnaciklama) select '" & Today.ToShortDateString() & "','GİRİŞ',10,'SATIŞ' from n")
                    App.Forms.Form1.KasaToolStripMenuItem.PerformClick()
                    App.Forms.frmkasa.btndersleriyazdir.PerformClick()

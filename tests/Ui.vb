@@ -21,6 +21,8 @@ Public Module Ui
     Public ReadOnly Answers As New Queue(Of DialogResult)
     ''' <summary>The file that the next file dialog picks.</summary>
     Public Dosya As String
+    ''' <summary>The pages of the last print preview.</summary>
+    Public Sayfalar As New List(Of Bitmap)
 
     Sub New()
         Dim thread As New Thread(Sub()
@@ -74,6 +76,7 @@ Public Module Ui
             Dim pages = CType(GetType(PrintPreviewControl).GetField("page_infos", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(preview.PrintPreviewControl), Array)
             If pages Is Nothing Then Continue For
             Messages.Add("ÖNİZLEME: " & pages.Length & " sayfa")
+            Sayfalar = pages.Cast(Of Object).Select(Function(p) New Bitmap(CType(p, Printing.PreviewPageInfo).Image)).ToList()
             preview.Close()
         Next
         ' A file dialog gets the file name typed in and its Open button pressed, once the timer's
