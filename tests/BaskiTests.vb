@@ -68,10 +68,7 @@ Public Class BaskiTests
     <Fact>
     Public Sub TeacherOwedListAndCashBookPrint()
         Ui.Run(Sub()
-                   Ui.Login("deneme", "deneme")
-                   Ogretmen("AHMET", "KAYA", "MATEMATİK")
-                   Ogrenci("ALİ", "YILMAZ", "9.SINIF")
-                   PlanliDers("MATEMATİK", "AHMET KAYA", "40", "25")
+                   OgretmenVeOgrenci()
                    Etut("ALİ", "MATEMATİK", "1,5 SAAT")
                    App.Forms.Form1.ÖğretmenVerecekListesiToolStripMenuItem.PerformClick()
                    App.Forms.frmogretmenodeme.btnyazdir.PerformClick()

@@ -40,6 +40,14 @@ Public Module Islem
         Return f.lblogretmenid.Text
     End Function
 
+    ''' <summary>Logs in at the office and saves a teacher, a student and the student's planned lesson with him.</summary>
+    Public Sub OgretmenVeOgrenci()
+        Ui.Login("deneme", "deneme")
+        Ogretmen("AHMET", "KAYA", "MATEMATİK")
+        Ogrenci("ALİ", "YILMAZ", "9.SINIF")
+        PlanliDers("MATEMATİK", "AHMET KAYA", "40", "25")
+    End Sub
+
     ''' <summary>Saves a new student in Öğrenci İşlemleri and returns the number given.</summary>
     Public Function Ogrenci(ByVal adi As String, ByVal soyadi As String, ByVal sinifi As String) As String
         App.Forms.Form1.ÖğrenciİşlemleriToolStripMenuItem.PerformClick()

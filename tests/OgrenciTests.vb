@@ -52,10 +52,7 @@ Public Class OgrenciTests
     <Fact>
     Public Sub StudentIsDeletedOnlyWithAZeroBalance()
         Ui.Run(Sub()
-                   Ui.Login("deneme", "deneme")
-                   Ogretmen("AHMET", "KAYA", "MATEMATİK")
-                   Ogrenci("ALİ", "YILMAZ", "9.SINIF")
-                   PlanliDers("MATEMATİK", "AHMET KAYA", "40", "25")
+                   OgretmenVeOgrenci()
                    Etut("ALİ", "MATEMATİK", "1 SAAT")
                    Dim f = App.Forms.frmogrenci
                    Sec("ALİ")
@@ -122,10 +119,7 @@ Public Class OgrenciTests
     <Fact>
     Public Sub CancellingACompletedLessonUpdatesTheTotals()
         Ui.Run(Sub()
-                   Ui.Login("deneme", "deneme")
-                   Ogretmen("AHMET", "KAYA", "MATEMATİK")
-                   Ogrenci("ALİ", "YILMAZ", "9.SINIF")
-                   PlanliDers("MATEMATİK", "AHMET KAYA", "40", "25")
+                   OgretmenVeOgrenci()
                    Etut("ALİ", "MATEMATİK", "1,5 SAAT")
                    Dim f = App.Forms.frmogrenci
                    Sec("ALİ")

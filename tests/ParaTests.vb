@@ -3,13 +3,6 @@ Imports App = Özel_Ders_Takip_Büro.My.MyProject
 Public Class ParaTests
     Private Shared ReadOnly Bugun As String = Today.ToShortDateString()
 
-    Private Shared Sub OgretmenVeOgrenci()
-        Ui.Login("deneme", "deneme")
-        Ogretmen("AHMET", "KAYA", "MATEMATİK")
-        Ogrenci("ALİ", "YILMAZ", "9.SINIF")
-        PlanliDers("MATEMATİK", "AHMET KAYA", "40", "25")
-    End Sub
-
     <Fact>
     Public Sub LessonIsRecordedWithFeeAndSharesScaledByTheHours()
         Ui.Run(Sub()
