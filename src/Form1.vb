@@ -12,69 +12,72 @@ Public Class Form1
         ' The connection stays closed between refreshes. Each query's reader must be closed before
         ' the next ExecuteReader on this same connection.
         conn.Open()
-        cmd.CommandText = "select count(*) as toplam from tblogrenci"
-        dr = cmd.ExecuteReader
-        dr.Read()
-        tssogrencisayisi.Text = "Öğrenci Sayısı : " & dr("toplam")
-        dr.Close()
-        cmd.CommandText = "select count(*) as toplam from tblogretmen"
-        dr = cmd.ExecuteReader
-        dr.Read()
-        tssogretmensayisi.Text = "Öğretmen Sayısı : " & dr("toplam")
-        dr.Close()
-        cmd.CommandText = "select sum(alnsaat) as toplam from tblalinandersler"
-        dr = cmd.ExecuteReader
-        dr.Read()
-        tsstoplamders.Text = "Ders Sayısı : " & dr("toplam") & " Saat"
-        dr.Close()
-        cmd.CommandText = "select sum(alndersucreti) as toplam from tblalinandersler"
-        dr = cmd.ExecuteReader
-        dr.Read()
-        ' SUM over an empty table gives Null, and assigning DBNull to a Double throws, so the
-        ' total falls back to 0. COUNT always returns a number, so the counts above need no guard.
         Try
-            toplamalinander = dr("toplam")
-        Catch
-            toplamalinander = 0
+            cmd.CommandText = "select count(*) as toplam from tblogrenci"
+            dr = cmd.ExecuteReader
+            dr.Read()
+            tssogrencisayisi.Text = "Öğrenci Sayısı : " & dr("toplam")
+            dr.Close()
+            cmd.CommandText = "select count(*) as toplam from tblogretmen"
+            dr = cmd.ExecuteReader
+            dr.Read()
+            tssogretmensayisi.Text = "Öğretmen Sayısı : " & dr("toplam")
+            dr.Close()
+            cmd.CommandText = "select sum(alnsaat) as toplam from tblalinandersler"
+            dr = cmd.ExecuteReader
+            dr.Read()
+            tsstoplamders.Text = "Ders Sayısı : " & dr("toplam") & " Saat"
+            dr.Close()
+            cmd.CommandText = "select sum(alndersucreti) as toplam from tblalinandersler"
+            dr = cmd.ExecuteReader
+            dr.Read()
+            ' SUM over an empty table gives Null, and assigning DBNull to a Double throws, so the
+            ' total falls back to 0. COUNT always returns a number, so the counts above need no guard.
+            Try
+                toplamalinander = dr("toplam")
+            Catch
+                toplamalinander = 0
+            End Try
+            tsstoplamucret.Text = "Ders Ücreti : " & toplamalinander & " TL"
+            dr.Close()
+            cmd.CommandText = "select sum(alntutar) as toplam from tblodeme"
+            dr = cmd.ExecuteReader
+            dr.Read()
+            Try
+                toplamodeme = dr("toplam")
+            Catch
+                toplamodeme = 0
+            End Try
+            tsstoplamalinan.Text = "Alınan Ücret : " & toplamodeme & " TL"
+            dr.Close()
+            ' Owed by students = lesson fees minus payments received, e.g. 1500 - 1200 = 300 TL. Both
+            ' totals must already be read at this point.
+            tsstoplamkalan.Text = "Alacak : " & toplamalinander - toplamodeme & " TL"
+            cmd.CommandText = "select sum(alnogretmene) as toplam from tblalinandersler"
+            dr = cmd.ExecuteReader
+            dr.Read()
+            Try
+                toplamodenecekogretmen = dr("toplam")
+            Catch
+                toplamodenecekogretmen = 0
+            End Try
+            dr.Close()
+            cmd.CommandText = "select sum(alntutar) as toplam from tblogretmenodeme"
+            dr = cmd.ExecuteReader
+            dr.Read()
+            Try
+                toplamodenen = dr("toplam")
+            Catch
+                toplamodenen = 0
+            End Try
+            ' Still owed to teachers = teacher shares minus payments already made to teachers.
+            tssodenecek.Text = "Öğretmene Ödenecek : " & toplamodenecekogretmen - toplamodenen & " TL"
+            dr.Close()
+            ' Balance = cash in from students minus cash out to teachers, e.g. 1200 - 700 = 500 TL.
+            tsskazanc.Text = "Hesap Bakiyesi: " & toplamodeme - toplamodenen & " TL"
+        Finally
+            conn.Close()
         End Try
-        tsstoplamucret.Text = "Ders Ücreti : " & toplamalinander & " TL"
-        dr.Close()
-        cmd.CommandText = "select sum(alntutar) as toplam from tblodeme"
-        dr = cmd.ExecuteReader
-        dr.Read()
-        Try
-            toplamodeme = dr("toplam")
-        Catch
-            toplamodeme = 0
-        End Try
-        tsstoplamalinan.Text = "Alınan Ücret : " & toplamodeme & " TL"
-        dr.Close()
-        ' Owed by students = lesson fees minus payments received, e.g. 1500 - 1200 = 300 TL. Both
-        ' totals must already be read at this point.
-        tsstoplamkalan.Text = "Alacak : " & toplamalinander - toplamodeme & " TL"
-        cmd.CommandText = "select sum(alnogretmene) as toplam from tblalinandersler"
-        dr = cmd.ExecuteReader
-        dr.Read()
-        Try
-            toplamodenecekogretmen = dr("toplam")
-        Catch
-            toplamodenecekogretmen = 0
-        End Try
-        dr.Close()
-        cmd.CommandText = "select sum(alntutar) as toplam from tblogretmenodeme"
-        dr = cmd.ExecuteReader
-        dr.Read()
-        Try
-            toplamodenen = dr("toplam")
-        Catch
-            toplamodenen = 0
-        End Try
-        ' Still owed to teachers = teacher shares minus payments already made to teachers.
-        tssodenecek.Text = "Öğretmene Ödenecek : " & toplamodenecekogretmen - toplamodenen & " TL"
-        dr.Close()
-        ' Balance = cash in from students minus cash out to teachers, e.g. 1200 - 700 = 500 TL.
-        tsskazanc.Text = "Hesap Bakiyesi: " & toplamodeme - toplamodenen & " TL"
-        conn.Close()
     End Sub
 
     ''' <summary>

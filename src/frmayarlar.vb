@@ -14,29 +14,32 @@ Public Class frmayarlar
         cmd2.Connection = conn
         cmd2.CommandText = "select*from tblayar"
         conn.Open()
-        dr = cmd2.ExecuteReader
-        ' Only the first row is read. If tblayar is empty, Read returns False and the first field
-        ' access below throws.
-        dr.Read()
+        Try
+            dr = cmd2.ExecuteReader
+            ' Only the first row is read. If tblayar is empty, Read returns False and the first field
+            ' access below throws.
+            dr.Read()
 
-        hi1.Text = (dr("aln1"))
-        hi2.Text = (dr("aln2"))
-        hi3.Text = (dr("aln3"))
-        hi4.Text = (dr("aln4"))
-        hi5.Text = (dr("aln5"))
-        hi6.Text = (dr("aln6"))
-        hi7.Text = (dr("aln7"))
-        hi8.Text = (dr("aln8"))
-        hi9.Text = (dr("aln9"))
-        hi10.Text = (dr("aln10"))
-        hi11.Text = (dr("aln11"))
-        hi12.Text = (dr("aln12"))
-        hi13.Text = (dr("aln13"))
-        hi14.Text = (dr("aln14"))
-        hi15.Text = (dr("aln15"))
+            hi1.Text = (dr("aln1"))
+            hi2.Text = (dr("aln2"))
+            hi3.Text = (dr("aln3"))
+            hi4.Text = (dr("aln4"))
+            hi5.Text = (dr("aln5"))
+            hi6.Text = (dr("aln6"))
+            hi7.Text = (dr("aln7"))
+            hi8.Text = (dr("aln8"))
+            hi9.Text = (dr("aln9"))
+            hi10.Text = (dr("aln10"))
+            hi11.Text = (dr("aln11"))
+            hi12.Text = (dr("aln12"))
+            hi13.Text = (dr("aln13"))
+            hi14.Text = (dr("aln14"))
+            hi15.Text = (dr("aln15"))
 
-        dr.Close()
-        conn.Close()
+            dr.Close()
+        Finally
+            conn.Close()
+        End Try
 
 
         ' Filling the boxes above raises each TextChanged handler, which enables saving, so it is
@@ -52,17 +55,20 @@ Public Class frmayarlar
         Dim cmd3 As New OleDbCommand
         cmd3.Connection = conn
         conn.Open()
-        ' OLE DB matches ? placeholders by position and ignores parameter names, so the parameters
-        ' must be added in aln1 to aln15 order. There is no WHERE clause, so every row of tblayar
-        ' gets these values.
-        cmd3.CommandText = "update tblayar set aln1=?, aln2=?, aln3=?, aln4=?, aln5=?, aln6=?, aln7=?, aln8=?, aln9=?, aln10=?, aln11=?, aln12=?, aln13=?, aln14=?, aln15=?"
-        For i As Integer = 1 To 15
-            ' The boxes sit inside GroupBox4, so the lookup by Name goes through its Controls, not
-            ' the form's.
-            cmd3.Parameters.AddWithValue("@aln" & i, GroupBox4.Controls("hi" & i).Text)
-        Next
-        cmd3.ExecuteNonQuery()
-        conn.Close()
+        Try
+            ' OLE DB matches ? placeholders by position and ignores parameter names, so the parameters
+            ' must be added in aln1 to aln15 order. There is no WHERE clause, so every row of tblayar
+            ' gets these values.
+            cmd3.CommandText = "update tblayar set aln1=?, aln2=?, aln3=?, aln4=?, aln5=?, aln6=?, aln7=?, aln8=?, aln9=?, aln10=?, aln11=?, aln12=?, aln13=?, aln14=?, aln15=?"
+            For i As Integer = 1 To 15
+                ' The boxes sit inside GroupBox4, so the lookup by Name goes through its Controls, not
+                ' the form's.
+                cmd3.Parameters.AddWithValue("@aln" & i, GroupBox4.Controls("hi" & i).Text)
+            Next
+            cmd3.ExecuteNonQuery()
+        Finally
+            conn.Close()
+        End Try
         btnkaydet.Enabled = False
     End Sub
 

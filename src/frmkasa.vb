@@ -155,14 +155,17 @@ Public Class frmkasa
         Dim cmd As New OleDbCommand
         cmd.Connection = conn
         conn.Open()
-        cmd.CommandText = "insert into tblkasa (alntarih,alnislemtipi,alntutar,alnaciklama) values (?,?,?,?)"
-        cmd.Parameters.AddWithValue("?", DateTimePicker1.Text)
-        cmd.Parameters.AddWithValue("?", cmbislemtipi.Text)
-        ' LostFocus appends " TL" for display, so it is stripped before the amount is stored.
-        cmd.Parameters.AddWithValue("?", Replace(txttutar.Text, " TL", ""))
-        cmd.Parameters.AddWithValue("?", cmbaciklama.Text)
-        cmd.ExecuteNonQuery()
-        conn.Close()
+        Try
+            cmd.CommandText = "insert into tblkasa (alntarih,alnislemtipi,alntutar,alnaciklama) values (?,?,?,?)"
+            cmd.Parameters.AddWithValue("?", DateTimePicker1.Text)
+            cmd.Parameters.AddWithValue("?", cmbislemtipi.Text)
+            ' LostFocus appends " TL" for display, so it is stripped before the amount is stored.
+            cmd.Parameters.AddWithValue("?", Replace(txttutar.Text, " TL", ""))
+            cmd.Parameters.AddWithValue("?", cmbaciklama.Text)
+            cmd.ExecuteNonQuery()
+        Finally
+            conn.Close()
+        End Try
         yeni()
         kasa()
         hesapla()

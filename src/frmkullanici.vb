@@ -38,18 +38,21 @@ Public Class frmkullanici
             Exit Sub
         End If
         conn.Open()
-        sifreislemleri.CommandText = "update tblayar set alnkuladi=?,alnkulsifre=?,alnkuladi2=?,alnkulsifre2=?"
-        sifreislemleri.Parameters.Clear()
-        sifreislemleri.Parameters.AddWithValue("@alnkuladi", txtadi.Text)
-        sifreislemleri.Parameters.AddWithValue("@alnkulsifre", txtyenisifre.Text)
-        sifreislemleri.Parameters.AddWithValue("@alnkuladi2", txtadi2.Text)
-        sifreislemleri.Parameters.AddWithValue("@alnkulsifre2", txtyenisifre2.Text)
+        Try
+            sifreislemleri.CommandText = "update tblayar set alnkuladi=?,alnkulsifre=?,alnkuladi2=?,alnkulsifre2=?"
+            sifreislemleri.Parameters.Clear()
+            sifreislemleri.Parameters.AddWithValue("@alnkuladi", txtadi.Text)
+            sifreislemleri.Parameters.AddWithValue("@alnkulsifre", txtyenisifre.Text)
+            sifreislemleri.Parameters.AddWithValue("@alnkuladi2", txtadi2.Text)
+            sifreislemleri.Parameters.AddWithValue("@alnkulsifre2", txtyenisifre2.Text)
 
-        sifreislemleri.ExecuteNonQuery()
+            sifreislemleri.ExecuteNonQuery()
 
-        MsgBox("İşlem başarılı.", MsgBoxStyle.Information, "BİLGİ")
+            MsgBox("İşlem başarılı.", MsgBoxStyle.Information, "BİLGİ")
 
-        conn.Close()
+        Finally
+            conn.Close()
+        End Try
         Me.Close()
     End Sub
     Private Sub txteskisifre_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txteskisifre.TextChanged

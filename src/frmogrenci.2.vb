@@ -9,22 +9,25 @@ Partial Public Class frmogrenci
         ' conn is shared by every method here. Each one closes it before returning, because Open
         ' fails on an already open connection.
         conn.Open()
-        kmt.CommandText = "select*from tblogrenci where alnono=?"
-        kmt.Parameters.AddWithValue("?", lblogrencino.Text)
-        dr = kmt.ExecuteReader
-        ' lblogrencino must already hold the student number. The text is then rewritten from the
-        ' row.
-        dr.Read()
-        lblogrencino.Text = dr.Item("alnono")
-        txtadi.Text = dr.Item("alnogrenciadi")
-        txtsoyadi.Text = dr.Item("alnogrencisoyadi")
-        cmbsinifi.Text = dr.Item("alnsinifi")
-        txttelefonu.Text = dr.Item("alntel")
-        txtvelitelefonu.Text = dr.Item("alnvelitel")
-        txtadresi.Text = dr.Item("alnadres")
-        txtvelisi.Text = dr.Item("alnvelisi")
-        dr.Close()
-        conn.Close()
+        Try
+            kmt.CommandText = "select*from tblogrenci where alnono=?"
+            kmt.Parameters.AddWithValue("?", lblogrencino.Text)
+            dr = kmt.ExecuteReader
+            ' lblogrencino must already hold the student number. The text is then rewritten from the
+            ' row.
+            dr.Read()
+            lblogrencino.Text = dr.Item("alnono")
+            txtadi.Text = dr.Item("alnogrenciadi")
+            txtsoyadi.Text = dr.Item("alnogrencisoyadi")
+            cmbsinifi.Text = dr.Item("alnsinifi")
+            txttelefonu.Text = dr.Item("alntel")
+            txtvelitelefonu.Text = dr.Item("alnvelitel")
+            txtadresi.Text = dr.Item("alnadres")
+            txtvelisi.Text = dr.Item("alnvelisi")
+            dr.Close()
+        Finally
+            conn.Close()
+        End Try
     End Sub
     Public Sub alinandersler()
         DataGridView3.Rows.Clear()

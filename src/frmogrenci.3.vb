@@ -377,30 +377,32 @@ Partial Public Class frmogrenci
         Dim komut6 As New System.Data.OleDb.OleDbCommand
         komut6.Connection = conn
         conn.Open()
+        Try
+            Dim ogretmenid As String
+            ogretmenid = ""
+            ' Matches the teacher by full name and branch. If several rows match, the first row's id
+            ' is used. If none match, reading alnogretmenid throws.
+            komut6.CommandText = "select alnogretmenid,alnadi,alnsoyadi,alnbransi from tblogretmen where alnadi &' ' & alnsoyadi =? and alnbransi=?"
+            komut6.Parameters.AddWithValue("@ogretmen", cmbogretmen.Text)
+            komut6.Parameters.AddWithValue("@alnbransi", cmbders.Text)
+            dr = komut6.ExecuteReader
+            dr.Read()
+            ogretmenid = dr("alnogretmenid")
+            dr.Close()
 
-        Dim ogretmenid As String
-        ogretmenid = ""
-        ' Matches the teacher by full name and branch. If several rows match, the first row's id
-        ' is used. If none match, reading alnogretmenid throws.
-        komut6.CommandText = "select alnogretmenid,alnadi,alnsoyadi,alnbransi from tblogretmen where alnadi &' ' & alnsoyadi =? and alnbransi=?"
-        komut6.Parameters.AddWithValue("@ogretmen", cmbogretmen.Text)
-        komut6.Parameters.AddWithValue("@alnbransi", cmbders.Text)
-        dr = komut6.ExecuteReader
-        dr.Read()
-        ogretmenid = dr("alnogretmenid")
-        dr.Close()
-
-        komut6.Parameters.Clear()
-        komut6.CommandText = "insert into tblalinacakdersler (alnogrencino,alnders,alnogretmen,alndersucreti,alnogretmene,alnkuruma,alnogrtid) values (?, ?,?,?,?,?,?)"
-        komut6.Parameters.AddWithValue("@alnogrencino", lblogrencino.Text)
-        komut6.Parameters.AddWithValue("@alnders", cmbders.Text)
-        komut6.Parameters.AddWithValue("@alnogretmen", cmbogretmen.Text)
-        komut6.Parameters.AddWithValue("@alndersucreti", txtdersucreti.Text)
-        komut6.Parameters.AddWithValue("@alnogretmene", txtogretmene.Text)
-        komut6.Parameters.AddWithValue("@alnkuruma", txtkuruma.Text)
-        komut6.Parameters.AddWithValue("@alnogrtid", ogretmenid)
-        komut6.ExecuteNonQuery()
-        conn.Close()
+            komut6.Parameters.Clear()
+            komut6.CommandText = "insert into tblalinacakdersler (alnogrencino,alnders,alnogretmen,alndersucreti,alnogretmene,alnkuruma,alnogrtid) values (?, ?,?,?,?,?,?)"
+            komut6.Parameters.AddWithValue("@alnogrencino", lblogrencino.Text)
+            komut6.Parameters.AddWithValue("@alnders", cmbders.Text)
+            komut6.Parameters.AddWithValue("@alnogretmen", cmbogretmen.Text)
+            komut6.Parameters.AddWithValue("@alndersucreti", txtdersucreti.Text)
+            komut6.Parameters.AddWithValue("@alnogretmene", txtogretmene.Text)
+            komut6.Parameters.AddWithValue("@alnkuruma", txtkuruma.Text)
+            komut6.Parameters.AddWithValue("@alnogrtid", ogretmenid)
+            komut6.ExecuteNonQuery()
+        Finally
+            conn.Close()
+        End Try
         alinacakdersler()
         dersler()
 

@@ -26,17 +26,19 @@ Public Class frmogrenciara
         ' conn is shared with txtara_TextChanged. Open fails on a connection that is already open,
         ' so every path must close it before returning.
         conn.Open()
+        Try
+            commd.CommandText = "select alnono,alnogrenciadi,alnogrencisoyadi,alnsinifi from tblogrenci order by alnogrenciadi,alnogrencisoyadi"
 
-        commd.CommandText = "select alnono,alnogrenciadi,alnogrencisoyadi,alnsinifi from tblogrenci order by alnogrenciadi,alnogrencisoyadi"
-
-        dr = commd.ExecuteReader
-        Do While dr.Read
-            ' Cell 0 holds the hidden alnono that the double-click reads back. Cell 1 joins first
-            ' name and surname with one space, the same form the search filter matches.
-            DataGridView2.Rows.Add(dr("alnono"), dr("alnogrenciadi") & " " & dr("alnogrencisoyadi"), dr("alnsinifi"))
-        Loop
-        dr.Close()
-        conn.Close()
+            dr = commd.ExecuteReader
+            Do While dr.Read
+                ' Cell 0 holds the hidden alnono that the double-click reads back. Cell 1 joins first
+                ' name and surname with one space, the same form the search filter matches.
+                DataGridView2.Rows.Add(dr("alnono"), dr("alnogrenciadi") & " " & dr("alnogrencisoyadi"), dr("alnsinifi"))
+            Loop
+            dr.Close()
+        Finally
+            conn.Close()
+        End Try
         txtara.Select()
     End Sub
 
@@ -71,19 +73,22 @@ Public Class frmogrenciara
 
 
         conn.Open()
-        ' The ? parameter is positional, so the name "@ara" is not used for matching. The filter
-        ' matches the start of "first surname", so typing "Ali Y" matches Ali Yılmaz.
-        commd.CommandText = "select alnono,alnogrenciadi,alnogrencisoyadi,alnsinifi from tblogrenci where alnogrenciadi &' ' & alnogrencisoyadi like ? order by alnogrenciadi,alnogrencisoyadi"
-        ' With an empty box the pattern is just "%", so clearing the box restores the full list.
-        commd.Parameters.AddWithValue("@ara", txtara.Text & "%")
+        Try
+            ' The ? parameter is positional, so the name "@ara" is not used for matching. The filter
+            ' matches the start of "first surname", so typing "Ali Y" matches Ali Yılmaz.
+            commd.CommandText = "select alnono,alnogrenciadi,alnogrencisoyadi,alnsinifi from tblogrenci where alnogrenciadi &' ' & alnogrencisoyadi like ? order by alnogrenciadi,alnogrencisoyadi"
+            ' With an empty box the pattern is just "%", so clearing the box restores the full list.
+            commd.Parameters.AddWithValue("@ara", txtara.Text & "%")
 
-        dr = commd.ExecuteReader
-        Do While dr.Read
+            dr = commd.ExecuteReader
+            Do While dr.Read
 
-            DataGridView2.Rows.Add(dr("alnono"), dr("alnogrenciadi") & " " & dr("alnogrencisoyadi"), dr("alnsinifi"))
-        Loop
-        dr.Close()
-        conn.Close()
+                DataGridView2.Rows.Add(dr("alnono"), dr("alnogrenciadi") & " " & dr("alnogrencisoyadi"), dr("alnsinifi"))
+            Loop
+            dr.Close()
+        Finally
+            conn.Close()
+        End Try
 
     End Sub
 

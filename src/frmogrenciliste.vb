@@ -282,20 +282,22 @@ Public Class frmogrenciliste
         Dim cmd As New OleDbCommand
         cmd.Connection = conn
         conn.Open()
+        Try
+            ' This matches the start of "first last" as the grid shows it. Under the Jet OLE DB
+            ' provider % is the wildcard, so a typed % or _ also acts as one. The ? parameter is bound
+            ' by position, not name.
+            cmd.CommandText = "select * from tblogrenci where alnogrenciadi &' ' & alnogrencisoyadi like ? order by alnogrenciadi,alnogrencisoyadi"
+            cmd.Parameters.AddWithValue("?", txtadisoyadi.Text & "%")
 
-        ' This matches the start of "first last" as the grid shows it. Under the Jet OLE DB
-        ' provider % is the wildcard, so a typed % or _ also acts as one. The ? parameter is bound
-        ' by position, not name.
-        cmd.CommandText = "select * from tblogrenci where alnogrenciadi &' ' & alnogrencisoyadi like ? order by alnogrenciadi,alnogrencisoyadi"
-        cmd.Parameters.AddWithValue("?", txtadisoyadi.Text & "%")
-
-        dr = cmd.ExecuteReader
-        While dr.Read
-            DataGridView3.Rows.Add(dr.Item("alnono"), sayac, dr.Item("alnogrenciadi") & " " & dr.Item("alnogrencisoyadi"), dr.Item("alnsinifi"), dr.Item("alntel"), dr.Item("alnvelisi"), dr.Item("alnvelitel"))
-            sayac += 1
-        End While
-        dr.Close()
-        conn.Close()
+            dr = cmd.ExecuteReader
+            While dr.Read
+                DataGridView3.Rows.Add(dr.Item("alnono"), sayac, dr.Item("alnogrenciadi") & " " & dr.Item("alnogrencisoyadi"), dr.Item("alnsinifi"), dr.Item("alntel"), dr.Item("alnvelisi"), dr.Item("alnvelitel"))
+                sayac += 1
+            End While
+            dr.Close()
+        Finally
+            conn.Close()
+        End Try
         If DataGridView3.RowCount > 0 Then
             DataGridView3.Rows(0).Selected = False
         End If
@@ -322,18 +324,20 @@ Public Class frmogrenciliste
         Dim cmd As New OleDbCommand
         cmd.Connection = conn
         conn.Open()
+        Try
+            ' An empty box gives the pattern "%", which lists only rows whose field is not Null.
+            cmd.CommandText = "select * from tblogrenci where alnsinifi like ? order by alnogrenciadi,alnogrencisoyadi"
+            cmd.Parameters.AddWithValue("?", txtsinifi.Text & "%")
 
-        ' An empty box gives the pattern "%", which lists only rows whose field is not Null.
-        cmd.CommandText = "select * from tblogrenci where alnsinifi like ? order by alnogrenciadi,alnogrencisoyadi"
-        cmd.Parameters.AddWithValue("?", txtsinifi.Text & "%")
-
-        dr = cmd.ExecuteReader
-        While dr.Read
-            DataGridView3.Rows.Add(dr.Item("alnono"), sayac, dr.Item("alnogrenciadi") & " " & dr.Item("alnogrencisoyadi"), dr.Item("alnsinifi"), dr.Item("alntel"), dr.Item("alnvelisi"), dr.Item("alnvelitel"))
-            sayac += 1
-        End While
-        dr.Close()
-        conn.Close()
+            dr = cmd.ExecuteReader
+            While dr.Read
+                DataGridView3.Rows.Add(dr.Item("alnono"), sayac, dr.Item("alnogrenciadi") & " " & dr.Item("alnogrencisoyadi"), dr.Item("alnsinifi"), dr.Item("alntel"), dr.Item("alnvelisi"), dr.Item("alnvelitel"))
+                sayac += 1
+            End While
+            dr.Close()
+        Finally
+            conn.Close()
+        End Try
         If DataGridView3.RowCount > 0 Then
             DataGridView3.Rows(0).Selected = False
         End If
@@ -360,17 +364,19 @@ Public Class frmogrenciliste
         Dim cmd As New OleDbCommand
         cmd.Connection = conn
         conn.Open()
+        Try
+            cmd.CommandText = "select * from tblogrenci where alnvelisi like ? order by alnogrenciadi,alnogrencisoyadi"
+            cmd.Parameters.AddWithValue("?", txtvelisi.Text & "%")
 
-        cmd.CommandText = "select * from tblogrenci where alnvelisi like ? order by alnogrenciadi,alnogrencisoyadi"
-        cmd.Parameters.AddWithValue("?", txtvelisi.Text & "%")
-
-        dr = cmd.ExecuteReader
-        While dr.Read
-            DataGridView3.Rows.Add(dr.Item("alnono"), sayac, dr.Item("alnogrenciadi") & " " & dr.Item("alnogrencisoyadi"), dr.Item("alnsinifi"), dr.Item("alntel"), dr.Item("alnvelisi"), dr.Item("alnvelitel"))
-            sayac += 1
-        End While
-        dr.Close()
-        conn.Close()
+            dr = cmd.ExecuteReader
+            While dr.Read
+                DataGridView3.Rows.Add(dr.Item("alnono"), sayac, dr.Item("alnogrenciadi") & " " & dr.Item("alnogrencisoyadi"), dr.Item("alnsinifi"), dr.Item("alntel"), dr.Item("alnvelisi"), dr.Item("alnvelitel"))
+                sayac += 1
+            End While
+            dr.Close()
+        Finally
+            conn.Close()
+        End Try
         If DataGridView3.RowCount > 0 Then
             DataGridView3.Rows(0).Selected = False
         End If
@@ -401,17 +407,19 @@ Public Class frmogrenciliste
         Dim cmd As New OleDbCommand
         cmd.Connection = conn
         conn.Open()
+        Try
+            cmd.CommandText = "select * from tblogrenci where alntel like ? order by alnogrenciadi,alnogrencisoyadi"
+            cmd.Parameters.AddWithValue("?", txttel.Text & "%")
 
-        cmd.CommandText = "select * from tblogrenci where alntel like ? order by alnogrenciadi,alnogrencisoyadi"
-        cmd.Parameters.AddWithValue("?", txttel.Text & "%")
-
-        dr = cmd.ExecuteReader
-        While dr.Read
-            DataGridView3.Rows.Add(dr.Item("alnono"), sayac, dr.Item("alnogrenciadi") & " " & dr.Item("alnogrencisoyadi"), dr.Item("alnsinifi"), dr.Item("alntel"), dr.Item("alnvelisi"), dr.Item("alnvelitel"))
-            sayac += 1
-        End While
-        dr.Close()
-        conn.Close()
+            dr = cmd.ExecuteReader
+            While dr.Read
+                DataGridView3.Rows.Add(dr.Item("alnono"), sayac, dr.Item("alnogrenciadi") & " " & dr.Item("alnogrencisoyadi"), dr.Item("alnsinifi"), dr.Item("alntel"), dr.Item("alnvelisi"), dr.Item("alnvelitel"))
+                sayac += 1
+            End While
+            dr.Close()
+        Finally
+            conn.Close()
+        End Try
         If DataGridView3.RowCount > 0 Then
             DataGridView3.Rows(0).Selected = False
         End If
@@ -440,17 +448,19 @@ Public Class frmogrenciliste
         Dim cmd As New OleDbCommand
         cmd.Connection = conn
         conn.Open()
+        Try
+            cmd.CommandText = "select * from tblogrenci where alnvelitel like ? order by alnogrenciadi,alnogrencisoyadi"
+            cmd.Parameters.AddWithValue("?", txtvelitel.Text & "%")
 
-        cmd.CommandText = "select * from tblogrenci where alnvelitel like ? order by alnogrenciadi,alnogrencisoyadi"
-        cmd.Parameters.AddWithValue("?", txtvelitel.Text & "%")
-
-        dr = cmd.ExecuteReader
-        While dr.Read
-            DataGridView3.Rows.Add(dr.Item("alnono"), sayac, dr.Item("alnogrenciadi") & " " & dr.Item("alnogrencisoyadi"), dr.Item("alnsinifi"), dr.Item("alntel"), dr.Item("alnvelisi"), dr.Item("alnvelitel"))
-            sayac += 1
-        End While
-        dr.Close()
-        conn.Close()
+            dr = cmd.ExecuteReader
+            While dr.Read
+                DataGridView3.Rows.Add(dr.Item("alnono"), sayac, dr.Item("alnogrenciadi") & " " & dr.Item("alnogrencisoyadi"), dr.Item("alnsinifi"), dr.Item("alntel"), dr.Item("alnvelisi"), dr.Item("alnvelitel"))
+                sayac += 1
+            End While
+            dr.Close()
+        Finally
+            conn.Close()
+        End Try
         If DataGridView3.RowCount > 0 Then
             DataGridView3.Rows(0).Selected = False
         End If

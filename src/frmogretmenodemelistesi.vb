@@ -10,19 +10,22 @@ Public Class frmogretmenodemelistesi
         Dim cmd As New OleDbCommand
         cmd.Connection = conn
         conn.Open()
-        ' DateValue orders rows by calendar date rather than by the stored text, and the id breaks
-        ' ties between payments on the same day.
-        cmd.CommandText = "select*from tblogretmenodeme  order by datevalue(alntarih),alnodemeid"
-        dr = cmd.ExecuteReader
-        Do While dr.Read
+        Try
+            ' DateValue orders rows by calendar date rather than by the stored text, and the id breaks
+            ' ties between payments on the same day.
+            cmd.CommandText = "select*from tblogretmenodeme  order by datevalue(alntarih),alnodemeid"
+            dr = cmd.ExecuteReader
+            Do While dr.Read
 
-            ' Values must follow the grid's column order, with the id in the hidden first column.
-            ' The amount becomes text such as "250 TL", so the grid cannot sum or sort it as a
-            ' number.
-            DataGridView3.Rows.Add(dr("alnodemeid"), dr("alntarih"), dr("alnogretmen"), dr("alnbransi"), dr("alntutar") & " TL")
-        Loop
-        dr.Close()
-        conn.Close()
+                ' Values must follow the grid's column order, with the id in the hidden first column.
+                ' The amount becomes text such as "250 TL", so the grid cannot sum or sort it as a
+                ' number.
+                DataGridView3.Rows.Add(dr("alnodemeid"), dr("alntarih"), dr("alnogretmen"), dr("alnbransi"), dr("alntutar") & " TL")
+            Loop
+            dr.Close()
+        Finally
+            conn.Close()
+        End Try
         If DataGridView3.RowCount > 0 Then
             DataGridView3.Rows(0).Selected = False
             ' Scrolls to the last row, which holds the latest date.

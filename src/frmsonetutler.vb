@@ -65,12 +65,15 @@ Public Class frmsonetutler
             Dim cmd As New OleDbCommand
             cmd.Connection = conn
             conn.Open()
-            cmd.CommandText = "delete*from tblalinandersler where alnalinandersid=?"
-            ' Cells(0) is the hidden id column, so the delete depends on that column staying
-            ' first.
-            cmd.Parameters.AddWithValue("?", DataGridView3.CurrentRow.Cells(0).Value)
-            cmd.ExecuteNonQuery()
-            conn.Close()
+            Try
+                cmd.CommandText = "delete*from tblalinandersler where alnalinandersid=?"
+                ' Cells(0) is the hidden id column, so the delete depends on that column staying
+                ' first.
+                cmd.Parameters.AddWithValue("?", DataGridView3.CurrentRow.Cells(0).Value)
+                cmd.ExecuteNonQuery()
+            Finally
+                conn.Close()
+            End Try
             Form1.anahesap()
             dersgetir()
 

@@ -46,6 +46,11 @@ Public Class OgrenciTests
                    f.btnkaydet.PerformClick()
                    Assert.Equal({"VELİ YILMAZ", "VELİ YILMAZ"}, Satirlar("select alnogrenci from tblalinandersler"))
                    Assert.Equal({"VELİ YILMAZ|VELİ YILMAZ"}, Satirlar("select alnogrenci,alnvelisi from tblodeme"))
+                   ' A student saved with no address fails to load, and the next one still loads.
+                   Calistir("update tblogrenci set alnadres=null where alnono=2")
+                   Assert.ThrowsAny(Of Exception)(Sub() Sec("AYŞE"))
+                   Sec("VELİ")
+                   Assert.Equal("VELİ", f.txtadi.Text)
                End Sub)
     End Sub
 
@@ -87,6 +92,17 @@ Public Class OgrenciTests
                    PlanliDers("MATEMATİK", "AHMET KAYA", "60", "30")
                    Assert.Equal({"HATA!: Öğrenciye AHMET KAYA adlı öğretmenden MATEMATİK dersi zaten tanımlanmış."}, Ui.Messages)
                    Assert.Equal({"1|MATEMATİK|AHMET KAYA|50|30|20|1"}, Satirlar("select alnogrencino,alnders,alnogretmen,alndersucreti,alnogretmene,alnkuruma,alnogrtid from tblalinacakdersler"))
+                   ' A teacher renamed after the list was filled is not found, and the next lesson is still added.
+                   f.cmbders.SelectedItem = "MATEMATİK"
+                   Calistir("update tblogretmen set alnadi='BORA' where alnadi='BURAK'")
+                   f.cmbogretmen.SelectedItem = "BURAK ER"
+                   f.txtdersucreti.Text = "70"
+                   f.txtogretmene.Text = "30"
+                   Assert.ThrowsAny(Of Exception)(AddressOf f.btnyeniders.PerformClick)
+                   PlanliDers("FİZİK", "ZEYNEP AK", "60", "30")
+                   Ui.Answers.Enqueue(DialogResult.Yes)
+                   f.DataGridView2.CurrentCell = f.DataGridView2.Rows(1).Cells(1)
+                   f.SeçiliDersiİptalEtToolStripMenuItem.PerformClick()
                    Ui.Answers.Enqueue(DialogResult.Yes)
                    f.DataGridView2.CurrentCell = f.DataGridView2.Rows(0).Cells(1)
                    f.SeçiliDersiİptalEtToolStripMenuItem.PerformClick()

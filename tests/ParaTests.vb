@@ -116,8 +116,10 @@ Public Class ParaTests
                    k.btnkaydet.PerformClick()
                    Assert.Equal({"HATA!: Lütfen tüm alanları doldurunuz."}, Ui.Messages)
                    k.cmbislemtipi.SelectedItem = "ÇIKIŞ"
-                   k.txttutar.Text = "40"
+                   k.txttutar.Text = "4O"
                    k.cmbaciklama.Text = "KIRTASİYE"
+                   Assert.ThrowsAny(Of Exception)(AddressOf k.btnkaydet.PerformClick)
+                   k.txttutar.Text = "40"
                    k.btnkaydet.PerformClick()
                    k.DateTimePicker1.Value = Today.AddDays(-3)
                    k.cmbislemtipi.SelectedItem = "GİRİŞ"
