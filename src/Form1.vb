@@ -166,6 +166,9 @@ Public Class Form1
     Private Sub ArkaplanResmiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ArkaplanResmiToolStripMenuItem.Click
         OpenFileDialog1.FileName = ""
         OpenFileDialog1.Filter = "Resim Dosyası (*.png)|*.png"
+        ' The dialog would otherwise leave the working directory, where logo.png and data.mdb
+        ' are found, in the picture's folder.
+        OpenFileDialog1.RestoreDirectory = True
         Dim dosyaisim As String = ""
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             dosyaisim = OpenFileDialog1.FileName
@@ -259,14 +262,17 @@ Public Class Form1
         OpenFileDialog2.Filter = "Veritabanı dosyaları (*.mdb) |*.mdb"
         ' The folder is created above, so this starting directory exists.
         OpenFileDialog2.InitialDirectory = Application.StartupPath & "\YEDEKLER"
+        ' The working directory, where data.mdb is, stays as it is after the dialog.
+        OpenFileDialog2.RestoreDirectory = True
         If OpenFileDialog2.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' Shows the last 19 characters of the chosen path without ".mdb". For files named by
             ' the backup step, this is the date-time stamp when Now prints as 19 characters.
             If MsgBox(Microsoft.VisualBasic.Right(Replace(OpenFileDialog2.FileName, ".mdb", ""), 19) & " tarih ve saatli yedeği geri yüklemek istiyor musunuz?", MsgBoxStyle.YesNo, "GERİ YÜKLEME") = MsgBoxResult.Yes Then
-                ' Copy without overwrite needs data.mdb gone first. The live database is deleted
-                ' before the copy runs.
+                ' The backup is copied beside data.mdb first, so a copy that fails leaves the live
+                ' database in place.
+                System.IO.File.Copy(OpenFileDialog2.FileName, "data.mdb.yeni", True)
                 Kill("data.mdb")
-                System.IO.File.Copy(OpenFileDialog2.FileName, "data.mdb")
+                Rename("data.mdb.yeni", "data.mdb")
                 MsgBox(Microsoft.VisualBasic.Right(Replace(OpenFileDialog2.FileName, ".mdb", ""), 19) & " tarih ve saatli yedek başarıyla geri yüklendi.", MsgBoxStyle.Information, "İşlem")
                 ' Reloads the status bar totals from the restored database.
                 anahesap()

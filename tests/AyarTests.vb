@@ -79,6 +79,11 @@ Public Class AyarTests
                    Assert.Equal("Öğrenci Sayısı : 0", App.Forms.Form1.tssogrencisayisi.Text)
                    Assert.Empty(Satirlar("select * from tblogrenci"))
                    Assert.EndsWith(" tarih ve saatli yedek başarıyla geri yüklendi.", Ui.Messages.Last())
+                   ' The live database picked as the backup is kept.
+                   Ui.Dosya = Path.GetFullPath("data.mdb")
+                   Ui.Answers.Enqueue(DialogResult.Yes)
+                   App.Forms.Form1.YedeğiGeriYükleToolStripMenuItem.PerformClick()
+                   Assert.Equal({"0"}, Satirlar("select count(*) from tblogrenci"))
                End Sub)
     End Sub
 
