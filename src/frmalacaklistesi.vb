@@ -272,6 +272,7 @@ Public Class frmalacaklistesi
                 If satir = 58 Then
                     e.HasMorePages = True
                     satir = 1
+                    myfont.Dispose() : myfont2.Dispose() : myfont3.Dispose() : myfont4.Dispose() : MyStringFormat.Dispose()
                     Exit Sub
                 End If
                 e.HasMorePages = False
@@ -304,6 +305,7 @@ Public Class frmalacaklistesi
         sira = 1
         satir = 1
         dgsatirno = 0
+        myfont.Dispose() : myfont2.Dispose() : myfont3.Dispose() : myfont4.Dispose() : MyStringFormat.Dispose()
         '-----------------------------------------------------------------------------------------
     End Sub
 End Class

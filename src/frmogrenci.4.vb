@@ -137,8 +137,8 @@ Partial Public Class frmogrenci
             alan2.Y = aralik
             e.Graphics.DrawString(DataGridView2.Rows(k).Cells(1).Value, font11bold, Brushes.Black, alan2, yazdircentered)
 
-            Dim saat As Integer = 0
-            Dim ucret As Integer = 0
+            Dim saat As Double = 0
+            Dim ucret As Double = 0
             For l = 0 To DataGridView3.RowCount - 1
 
                 ' A lesson's hours and fee are the sums of the DataGridView3 rows whose columns 2
@@ -146,9 +146,8 @@ Partial Public Class frmogrenci
                 ' Saat and 0 TL.
                 If DataGridView2.Rows(k).Cells(1).Value = DataGridView3.Rows(l).Cells(2).Value And DataGridView2.Rows(k).Cells(2).Value = DataGridView3.Rows(l).Cells(3).Value Then
 
-                    ' The " SAAT" suffix is removed and the remainder converted implicitly. saat
-                    ' is an Integer, so a fractional hour is rounded here, whereas the second
-                    ' report keeps it as a Double. For example, "3 SAAT" adds 3.
+                    ' The " SAAT" suffix is removed and the remainder converted implicitly, keeping
+                    ' fractions as the second report does. For example, "1,5 SAAT" adds 1.5.
                     saat += Replace(DataGridView3.Rows(l).Cells(4).Value, " SAAT", "")
                     ucret += Replace(DataGridView3.Rows(l).Cells(5).Value, " TL", "")
 
@@ -226,6 +225,7 @@ Partial Public Class frmogrenci
             aralik = aralik + 20
 
         Next
+        font18bold.Dispose() : font14bold.Dispose() : font11bold.Dispose() : yazdircentered.Dispose()
 
     End Sub
 
@@ -418,6 +418,7 @@ Partial Public Class frmogrenci
                 ' next PrintPage call resumes from dgsatirno.
                 e.HasMorePages = True
                 satir = 1
+                font18bold.Dispose() : font14bold.Dispose() : font11bold.Dispose() : yazdircentered.Dispose()
                 Exit Sub
 
             Else
@@ -485,6 +486,7 @@ Partial Public Class frmogrenci
         dgsatirno = 0
         satir = 1
         sira = 1
+        font18bold.Dispose() : font14bold.Dispose() : font11bold.Dispose() : yazdircentered.Dispose()
 
     End Sub
 End Class

@@ -353,6 +353,7 @@ Partial Public Class frmogrenci
                 ' Every page after the first has ilksayfa above 1, so the payments table and its
                 ' headers are drawn only on the first page.
                 ilksayfa = ilksayfa + 1
+                font.Dispose() : font1.Dispose() : font2.Dispose() : font3.Dispose() : font4.Dispose() : String_Format.Dispose()
                 Exit Sub
             Else
                 ' Set on every row, so the job ends when the rows run out before satir reaches 48.
@@ -374,9 +375,9 @@ Partial Public Class frmogrenci
             toplam2 = toplam2 + CDbl(Replace(DataGridView3.Rows(i).Cells(5).Value, " TL", ""))
         Next
 
-        ' With no lessons the row loop never runs and kenar is still 15, so the Ders column
-        ' position 125 is set directly.
-        If DataGridView3.RowCount = 0 Then
+        ' When no row was drawn on this page (no lessons, or the last page break fell after the
+        ' last row) kenar is still 15, so the Ders column position 125 is set directly.
+        If kenar = 15 Then
             kenar = 125
         Else
             ' After the lesson rows kenar is 15 + 30 + 80 + 120 + 69 + 69 = 383. Minus 258 gives
@@ -410,6 +411,7 @@ Partial Public Class frmogrenci
         dgsatirno = 0
         satir = 1
         sira = 1
+        font.Dispose() : font1.Dispose() : font2.Dispose() : font3.Dispose() : font4.Dispose() : String_Format.Dispose()
     End Sub
 
 End Class

@@ -240,6 +240,7 @@ Public Class frmogrenciliste
             If satir = 58 Then
                 e.HasMorePages = True
                 satir = 1
+                KagidaCizilecekPen.Dispose() : tablobasfont.Dispose() : dikeydegerfont.Dispose() : yatayfont.Dispose() : stringyatay.Dispose()
                 Exit Sub
             Else
                 ' Set on every row so that when the loop finishes, no further page is requested.
@@ -253,6 +254,7 @@ Public Class frmogrenciliste
         dgsatirno = 0
         satir = 1
         sira = 1
+        KagidaCizilecekPen.Dispose() : tablobasfont.Dispose() : dikeydegerfont.Dispose() : yatayfont.Dispose() : stringyatay.Dispose()
     End Sub
 
     ''' <summary>

@@ -212,13 +212,15 @@ Public Class frmogretmenodeme
                 sira += 1
 
                 wpic += yukseklik
-                dgsatirno = dgsatirno + 1
+                ' The next page starts at the grid row after the last one drawn.
+                dgsatirno = sayac4 + 1
                 satir = satir + 1
                 ' satir starts at 1, so a page break comes after 57 data rows; the next PrintPage
                 ' call resumes the loop at dgsatirno.
                 If satir = 58 Then
                     e.HasMorePages = True
                     satir = 1
+                    font8b.Dispose() : fontb.Dispose() : font8.Dispose() : fmt.Dispose()
                     Exit Sub
                 Else
                     e.HasMorePages = False
@@ -251,5 +253,6 @@ Public Class frmogretmenodeme
         sira = 1
         satir = 1
         dgsatirno = 0
+        font8b.Dispose() : fontb.Dispose() : font8.Dispose() : fmt.Dispose()
     End Sub
 End Class

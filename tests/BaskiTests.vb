@@ -8,15 +8,16 @@ Public Class BaskiTests
     End Function
 
     ''' <summary>
-    ''' Whether the last preview's first page shows the text as the program draws it (centred in the
-    ''' rectangle, in page hundredths of an inch): the same pixels inside the rectangle.
+    ''' Whether a page of the last preview (the first by default) shows the text as the program
+    ''' draws it (centred in the rectangle unless a format is given, in page hundredths of an inch):
+    ''' the same pixels inside the rectangle.
     ''' </summary>
-    Private Shared Function Basili(ByVal metin As String, ByVal yazi As Font, ByVal alan As Rectangle) As Boolean
+    Private Shared Function Basili(ByVal metin As String, ByVal yazi As Font, ByVal alan As Rectangle, Optional ByVal bicim As StringFormat = Nothing, Optional ByVal sayfaNo As Integer = 0) As Boolean
         Dim ornek As New Printing.PrintDocument With {.PrintController = New Printing.PreviewPrintController}
-        AddHandler ornek.PrintPage, Sub(s, e) e.Graphics.DrawString(metin, yazi, Brushes.Black, alan, New StringFormat With {.Alignment = StringAlignment.Center})
+        AddHandler ornek.PrintPage, Sub(s, e) e.Graphics.DrawString(metin, yazi, Brushes.Black, alan, If(bicim, New StringFormat With {.Alignment = StringAlignment.Center}))
         ornek.Print()
         Dim beklenen As New Bitmap(CType(ornek.PrintController, Printing.PreviewPrintController).GetPreviewPageInfo()(0).Image)
-        Dim sayfa = Ui.Sayfalar(0)
+        Dim sayfa = Ui.Sayfalar(sayfaNo)
         Dim olcek = sayfa.Width / ornek.DefaultPageSettings.PaperSize.Width
         For x = CInt((alan.Left + 1) * olcek) To CInt((alan.Right - 1) * olcek)
             For y = CInt((alan.Top + 1) * olcek) To CInt((alan.Bottom - 1) * olcek)
@@ -40,6 +41,12 @@ Public Class BaskiTests
                    f.TabControl1.SelectedTab = CType(f.btndersleriyazdir.Parent, TabPage)
                    f.btndersleriyazdir.PerformClick()
                    Assert.Equal("ÖNİZLEME: 2 sayfa", Onizleme())
+                   ' 47 lessons fill the form's first page: the totals go on the second, under Ders.
+                   Calistir("delete from tblalinandersler where alnalinandersid > 47")
+                   Sec("ALİ")
+                   f.btnyazdir.PerformClick()
+                   Assert.Equal("ÖNİZLEME: 2 sayfa", Onizleme())
+                   Assert.True(Basili("Toplam :", New Font("Arial", 10, FontStyle.Bold), New Rectangle(125, 235, 120, 18), New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}, sayfaNo:=1))
                    Calistir("delete from tblalinandersler where alnalinandersid > 3")
                    Sec("ALİ")
                    f.btndersleriyazdir.PerformClick()
