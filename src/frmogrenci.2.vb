@@ -60,10 +60,11 @@ Partial Public Class frmogrenci
         For i = 0 To DataGridView2.RowCount - 1
             Dim akur As Double = 0
             For zz = 0 To DataGridView3.RowCount - 1
-                ' Lessons are matched to a planned-lesson teacher by display text. Cell 3 here is
-                ' "adi soyadi" built above, so it must equal the teacher text in DataGridView2
-                ' column 2 exactly.
-                If DataGridView3.Rows(zz).Cells(3).Value = DataGridView2.Rows(i).Cells(2).Value Then
+                ' Lessons are matched to a planned lesson by display text: cell 3 here is "adi
+                ' soyadi" built above and must equal the teacher in DataGridView2 column 2, and
+                ' cell 2 the lesson in column 1, so a teacher planned for two lessons is not
+                ' counted twice.
+                If DataGridView3.Rows(zz).Cells(3).Value = DataGridView2.Rows(i).Cells(2).Value And DataGridView3.Rows(zz).Cells(2).Value = DataGridView2.Rows(i).Cells(1).Value Then
                     ' The " TL" suffix added when filling the grid is stripped before summing. For
                     ' example, "150 TL" becomes "150", which converts to 150.
                     akur = akur + Replace(DataGridView3.Rows(zz).Cells(6).Value, " TL", "")
