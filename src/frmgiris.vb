@@ -47,11 +47,11 @@ Public Class frmgiris
 
 
     Private Sub frmgiris_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Label1.Text = "Özel Ders Takip Büro v" + Mid(My.Application.Info.Version.ToString, 1, 3)
+        Label1.Text = "Özel Ders Takip Büro v" + My.Application.Info.Version.ToString(2)
 
         cpuno = cpuid()
 
-        Me.Text = "Özel Ders Takip Büro v" + Mid(My.Application.Info.Version.ToString, 1, 3)
+        Me.Text = "Özel Ders Takip Büro v" + My.Application.Info.Version.ToString(2)
         If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.AllUsersApplicationData & "\..\..\..\microsoft\" & "settingss.sys") = False Then
             My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.AllUsersApplicationData & "\..\..\..\microsoft\" & "settingss.sys", Today.Year & Today.DayOfYear & MD5_Donustur(cpuno), False)
         End If
