@@ -186,7 +186,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub GirişAyarlarıToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GirişAyarlarıToolStripMenuItem.Click
+    Private Sub GirişAyarlarıToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GirişAyarlarıToolStripMenuItem.Click
         frmkullanici.MdiParent = Me
         frmkullanici.Show()
     End Sub

@@ -301,7 +301,7 @@ Partial Public Class frmogrenci
         txtdersucreti.Select()
     End Sub
 
-    Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtodemetutari.KeyPress
+    Private Sub txtodemetutari_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtodemetutari.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             ' Comma (44) is let through as well, so the payment amount can carry a decimal part.
             ' The other boxes with this filter accept digits only.
@@ -447,7 +447,7 @@ Partial Public Class frmogrenci
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnodeme.Click
+    Private Sub btnodeme_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnodeme.Click
         If Trim(txtodemetutari.Text) = "" Then MsgBox("Lütfen ödeme tutarını giriniz.", vbCritical, "HATA!") : txtodemetutari.Select() : Exit Sub
         Dim komut As New System.Data.OleDb.OleDbCommand
         komut.Connection = conn
