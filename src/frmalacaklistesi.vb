@@ -28,9 +28,7 @@ Public Class frmalacaklistesi
         dr.Close()
 
         For sayac As Integer = 0 To DataGridView3.RowCount - 1
-            Dim toplamders, toplamodeme As New System.Double
-            toplamders = 0
-            toplamodeme = 0
+            Dim toplamders, toplamodeme As Double
             ' AddWithValue adds to the existing list, so the parameters are cleared before each
             ' query. The single "?" is bound by position, not by name.
             cmd1.Parameters.Clear()
@@ -88,8 +86,7 @@ Public Class frmalacaklistesi
 
         If DataGridView3.RowCount = 0 Then Exit Sub
         'visible şartı sağlanıyor. Artık hepsi görünmezse event gerçekleşmiyor
-        Dim sayac As New System.Int32
-        sayac = 0
+        Dim sayac As Integer = 0
         ' Rows hidden at load still count in RowCount, so only visible rows are counted here. If
         ' all are hidden, there is no listed student to open.
         For sayac5 As Integer = 0 To DataGridView3.RowCount - 1

@@ -164,7 +164,6 @@ Partial Public Class frmogrenci
         txtadi.Text = ""
         txtsoyadi.Text = ""
         cmbsinifi.Items.Clear()
-        cmbsinifi.Items.Clear()
         ' The class list is grades 1 to 12 plus three extra categories. It is rebuilt on every
         ' clear.
         For i = 1 To 12

@@ -62,7 +62,6 @@ Partial Public Class frmogrenci
                 MsgBox("ADI, SOYADI ve SINIFI alanları boş bırakılamaz.", vbCritical, "HATA!")
                 Exit Sub
             End If
-            numara = ""
             Dim komut7 As New System.Data.OleDb.OleDbCommand
             komut7.Connection = conn
             conn.Open()
@@ -379,7 +378,6 @@ Partial Public Class frmogrenci
         conn.Open()
         Try
             Dim ogretmenid As String
-            ogretmenid = ""
             ' Matches the teacher by full name and branch. If several rows match, the first row's id
             ' is used. If none match, reading alnogretmenid throws.
             komut6.CommandText = "select alnogretmenid,alnadi,alnsoyadi,alnbransi from tblogretmen where alnadi &' ' & alnsoyadi =? and alnbransi=?"
@@ -496,11 +494,9 @@ Partial Public Class frmogrenci
             My.Computer.Keyboard.SendKeys("{BS}")
         End If
 
-        Dim adet As Integer
-        adet = 0
         ' Counts the commas in the amount. A second comma is removed the same way, so at most one
         ' decimal separator remains.
-        adet = (From c As Char In txtodemetutari.Text.ToCharArray() Where c = "," Select c).Count()
+        Dim adet As Integer = (From c As Char In txtodemetutari.Text.ToCharArray() Where c = "," Select c).Count()
 
         If adet > 1 Then
             My.Computer.Keyboard.SendKeys("{BS}")

@@ -29,7 +29,6 @@ Public Class frmogretmenodeme
         Dim sayac As Integer
         Dim t As Double = 0
         Dim t1 As Double = 0
-        Dim toplam As Double
         For sayac = 0 To DataGridView3.RowCount - 1
             t1 = 0
             t = 0
