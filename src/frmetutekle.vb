@@ -167,7 +167,7 @@ Public Class frmetutekle
         Dim kmbt As OleDbCommand
         Dim saat As Double = 0
         Dim miktar As Double = 0
-        Dim ücret As Double = 0
+        Dim ogretmene As Double = 0
         Dim kuruma As Double = 0
         ' Strips the suffix and lets VB convert the rest to Double with the current culture, so
         ' "1,5" becomes 1.5 only where the comma is the decimal separator.
@@ -175,7 +175,7 @@ Public Class frmetutekle
         ' Shares scale with hours. For example, 2,5 hours with a unit fee of 40, a teacher share
         ' of 25 and an institution share of 15 gives 100, 62.5 and 37.5.
         miktar = saat * DataGridView4.CurrentRow.Cells(3).Value
-        ücret = saat * DataGridView4.CurrentRow.Cells(4).Value
+        ogretmene = saat * DataGridView4.CurrentRow.Cells(4).Value
         kuruma = saat * DataGridView4.CurrentRow.Cells(5).Value
 
         kmbt = New OleDbCommand
@@ -189,7 +189,7 @@ Public Class frmetutekle
         kmbt.Parameters.AddWithValue("?", DataGridView4.CurrentRow.Cells(2).Value.ToString)
         kmbt.Parameters.AddWithValue("?", saat.ToString)
         kmbt.Parameters.AddWithValue("?", miktar.ToString)
-        kmbt.Parameters.AddWithValue("?", ücret.ToString)
+        kmbt.Parameters.AddWithValue("?", ogretmene.ToString)
         kmbt.Parameters.AddWithValue("?", kuruma.ToString)
         ' Stores the student's full name alongside the number.
         kmbt.Parameters.AddWithValue("?", DataGridView2.CurrentRow.Cells(1).Value.ToString)
