@@ -17,13 +17,13 @@ Partial Public Class frmogrenci
         Dim alan5 As Rectangle
         Dim aralik As Integer
 
-        Dim font18bold As New Font("Arial", 12, FontStyle.Bold)
-        Dim font14bold As New Font("Arial", 10, FontStyle.Bold)
-        Dim font11bold As New Font("Arial", 10, FontStyle.Regular)
+        Dim fontbaslik As New Font("Arial", 12, FontStyle.Bold)
+        Dim fontsutunadi As New Font("Arial", 10, FontStyle.Bold)
+        Dim fontsatir As New Font("Arial", 10, FontStyle.Regular)
 
 
         alan1 = New Rectangle(0, 30, PrintDocument1.DefaultPageSettings.PaperSize.Width, PrintDocument1.DefaultPageSettings.PaperSize.Height)
-        e.Graphics.DrawString("Öğrenci Bilgi Formu", font18bold, Brushes.Black, alan1, yazdircentered)
+        e.Graphics.DrawString("Öğrenci Bilgi Formu", fontbaslik, Brushes.Black, alan1, yazdircentered)
 
         e.Graphics.DrawLine(Pens.Black, 0, 60, PrintDocument1.DefaultPageSettings.PaperSize.Width, 60)
 
@@ -35,94 +35,94 @@ Partial Public Class frmogrenci
         alan2 = New Rectangle(30, 70, 120, 20)
         alan3 = New Rectangle(30, 70, 670, 20)
 
-        e.Graphics.DrawString("Adı", font14bold, Brushes.Black, alan2, yazdircentered)
+        e.Graphics.DrawString("Adı", fontsutunadi, Brushes.Black, alan2, yazdircentered)
         ' Labels occupy 30 to 150 and values start at 150, so a value longer than 670 wide is
         ' clipped.
         alan3.X = 150
         alan3.Y = 70
-        e.Graphics.DrawString(": " & txtadi.Text, font11bold, Brushes.Black, alan3, yazdircentered)
+        e.Graphics.DrawString(": " & txtadi.Text, fontsatir, Brushes.Black, alan3, yazdircentered)
 
         alan2.X = 30
         alan2.Y = 90
-        e.Graphics.DrawString("Soyadı", font14bold, Brushes.Black, alan2, yazdircentered)
+        e.Graphics.DrawString("Soyadı", fontsutunadi, Brushes.Black, alan2, yazdircentered)
         alan3.X = 150
         alan3.Y = 90
-        e.Graphics.DrawString(": " & txtsoyadi.Text, font11bold, Brushes.Black, alan3, yazdircentered)
+        e.Graphics.DrawString(": " & txtsoyadi.Text, fontsatir, Brushes.Black, alan3, yazdircentered)
 
         alan2.X = 30
         alan2.Y = 110
-        e.Graphics.DrawString("Sınıfı", font14bold, Brushes.Black, alan2, yazdircentered)
+        e.Graphics.DrawString("Sınıfı", fontsutunadi, Brushes.Black, alan2, yazdircentered)
         alan3.X = 150
         alan3.Y = 110
-        e.Graphics.DrawString(": " & cmbsinifi.Text, font11bold, Brushes.Black, alan3, yazdircentered)
+        e.Graphics.DrawString(": " & cmbsinifi.Text, fontsatir, Brushes.Black, alan3, yazdircentered)
 
         alan2.X = 30
         alan2.Y = 130
-        e.Graphics.DrawString("Telefonu", font14bold, Brushes.Black, alan2, yazdircentered)
+        e.Graphics.DrawString("Telefonu", fontsutunadi, Brushes.Black, alan2, yazdircentered)
         alan3.X = 150
         alan3.Y = 130
-        e.Graphics.DrawString(": " & txttelefonu.Text, font11bold, Brushes.Black, alan3, yazdircentered)
+        e.Graphics.DrawString(": " & txttelefonu.Text, fontsatir, Brushes.Black, alan3, yazdircentered)
 
         alan2.X = 30
         alan2.Y = 150
-        e.Graphics.DrawString("Velisi", font14bold, Brushes.Black, alan2, yazdircentered)
+        e.Graphics.DrawString("Velisi", fontsutunadi, Brushes.Black, alan2, yazdircentered)
         alan3.X = 150
         alan3.Y = 150
-        e.Graphics.DrawString(": " & txtvelisi.Text, font11bold, Brushes.Black, alan3, yazdircentered)
+        e.Graphics.DrawString(": " & txtvelisi.Text, fontsatir, Brushes.Black, alan3, yazdircentered)
 
         alan2.X = 30
         alan2.Y = 170
-        e.Graphics.DrawString("Veli Telefonu", font14bold, Brushes.Black, alan2, yazdircentered)
+        e.Graphics.DrawString("Veli Telefonu", fontsutunadi, Brushes.Black, alan2, yazdircentered)
         alan3.X = 150
         alan3.Y = 170
-        e.Graphics.DrawString(": " & txtvelitelefonu.Text, font11bold, Brushes.Black, alan3, yazdircentered)
+        e.Graphics.DrawString(": " & txtvelitelefonu.Text, fontsatir, Brushes.Black, alan3, yazdircentered)
 
         alan2.X = 30
         alan2.Y = 190
-        e.Graphics.DrawString("Adresi", font14bold, Brushes.Black, alan2, yazdircentered)
+        e.Graphics.DrawString("Adresi", fontsutunadi, Brushes.Black, alan2, yazdircentered)
         alan3.X = 150
         alan3.Y = 190
-        e.Graphics.DrawString(": " & txtadresi.Text, font11bold, Brushes.Black, alan3, yazdircentered)
+        e.Graphics.DrawString(": " & txtadresi.Text, fontsatir, Brushes.Black, alan3, yazdircentered)
 
         alan2.X = 30
         alan2.Y = 210
-        e.Graphics.DrawString("Hizmet Ücreti", font14bold, Brushes.Black, alan2, yazdircentered)
+        e.Graphics.DrawString("Hizmet Ücreti", fontsutunadi, Brushes.Black, alan2, yazdircentered)
         alan3.X = 150
         alan3.Y = 210
-        e.Graphics.DrawString(": " & txttoplamucret.Text, font11bold, Brushes.Black, alan3, yazdircentered)
+        e.Graphics.DrawString(": " & txttoplamucret.Text, fontsatir, Brushes.Black, alan3, yazdircentered)
 
         alan2.X = 30
         alan2.Y = 230
-        e.Graphics.DrawString("Alınan Ücret", font14bold, Brushes.Black, alan2, yazdircentered)
+        e.Graphics.DrawString("Alınan Ücret", fontsutunadi, Brushes.Black, alan2, yazdircentered)
         alan3.X = 150
         alan3.Y = 230
-        e.Graphics.DrawString(": " & txttoplamalinan.Text, font11bold, Brushes.Black, alan3, yazdircentered)
+        e.Graphics.DrawString(": " & txttoplamalinan.Text, fontsatir, Brushes.Black, alan3, yazdircentered)
 
         alan2.X = 30
         alan2.Y = 250
-        e.Graphics.DrawString("Kalan Ücret", font14bold, Brushes.Black, alan2, yazdircentered)
+        e.Graphics.DrawString("Kalan Ücret", fontsutunadi, Brushes.Black, alan2, yazdircentered)
         alan3.X = 150
         alan3.Y = 250
-        e.Graphics.DrawString(": " & txttoplamkalan.Text, font11bold, Brushes.Black, alan3, yazdircentered)
+        e.Graphics.DrawString(": " & txttoplamkalan.Text, fontsatir, Brushes.Black, alan3, yazdircentered)
 
         alan1.X = 0
         alan1.Y = 300
         yazdircentered.Alignment = StringAlignment.Center
-        e.Graphics.DrawString("Verilen Dersler", font18bold, Brushes.Black, alan1, yazdircentered)
+        e.Graphics.DrawString("Verilen Dersler", fontbaslik, Brushes.Black, alan1, yazdircentered)
 
         e.Graphics.DrawLine(Pens.Black, 150, 335, 660, 335)
         yazdircentered.Alignment = StringAlignment.Center
         alan4 = New Rectangle(150, 350, 60, 20)
-        e.Graphics.DrawString("SIRA", font14bold, Brushes.Black, alan4, yazdircentered)
+        e.Graphics.DrawString("SIRA", fontsutunadi, Brushes.Black, alan4, yazdircentered)
         alan2.X = 240
         alan2.Y = 350
-        e.Graphics.DrawString("DERS", font14bold, Brushes.Black, alan2, yazdircentered)
+        e.Graphics.DrawString("DERS", fontsutunadi, Brushes.Black, alan2, yazdircentered)
         alan2.X = 390
         alan2.Y = 350
-        e.Graphics.DrawString("SAAT", font14bold, Brushes.Black, alan2, yazdircentered)
+        e.Graphics.DrawString("SAAT", fontsutunadi, Brushes.Black, alan2, yazdircentered)
         alan2.X = 540
         alan2.Y = 350
-        e.Graphics.DrawString("ÜCRET", font14bold, Brushes.Black, alan2, yazdircentered)
+        e.Graphics.DrawString("ÜCRET", fontsutunadi, Brushes.Black, alan2, yazdircentered)
 
         aralik = 370
 
@@ -131,11 +131,11 @@ Partial Public Class frmogrenci
 
             alan4.X = 150
             alan4.Y = aralik
-            e.Graphics.DrawString(k + 1 & ".", font11bold, Brushes.Black, alan4, yazdircentered)
+            e.Graphics.DrawString(k + 1 & ".", fontsatir, Brushes.Black, alan4, yazdircentered)
 
             alan2.X = 240
             alan2.Y = aralik
-            e.Graphics.DrawString(DataGridView2.Rows(k).Cells(1).Value, font11bold, Brushes.Black, alan2, yazdircentered)
+            e.Graphics.DrawString(DataGridView2.Rows(k).Cells(1).Value, fontsatir, Brushes.Black, alan2, yazdircentered)
 
             Dim saat As Double = 0
             Dim ucret As Double = 0
@@ -157,11 +157,11 @@ Partial Public Class frmogrenci
 
             alan2.X = 390
             alan2.Y = aralik
-            e.Graphics.DrawString(saat & " Saat", font11bold, Brushes.Black, alan2, yazdircentered)
+            e.Graphics.DrawString(saat & " Saat", fontsatir, Brushes.Black, alan2, yazdircentered)
 
             alan2.X = 540
             alan2.Y = aralik
-            e.Graphics.DrawString(ucret & " TL", font11bold, Brushes.Black, alan2, yazdircentered)
+            e.Graphics.DrawString(ucret & " TL", fontsatir, Brushes.Black, alan2, yazdircentered)
 
             aralik = aralik + 20
 
@@ -174,7 +174,7 @@ Partial Public Class frmogrenci
         alan1.X = 0
         alan1.Y = aralik
         yazdircentered.Alignment = StringAlignment.Center
-        e.Graphics.DrawString("Alınan Ödemeler", font18bold, Brushes.Black, alan1, yazdircentered)
+        e.Graphics.DrawString("Alınan Ödemeler", fontbaslik, Brushes.Black, alan1, yazdircentered)
 
         aralik = aralik + 35
         e.Graphics.DrawLine(Pens.Black, 150, aralik, 660, aralik)
@@ -183,19 +183,19 @@ Partial Public Class frmogrenci
 
         alan4.X = 150
         alan4.Y = aralik
-        e.Graphics.DrawString("SIRA", font14bold, Brushes.Black, alan4, yazdircentered)
+        e.Graphics.DrawString("SIRA", fontsutunadi, Brushes.Black, alan4, yazdircentered)
 
         alan2.X = 240
         alan2.Y = aralik
-        e.Graphics.DrawString("TARİH", font14bold, Brushes.Black, alan2, yazdircentered)
+        e.Graphics.DrawString("TARİH", fontsutunadi, Brushes.Black, alan2, yazdircentered)
 
         alan2.X = 390
         alan2.Y = aralik
-        e.Graphics.DrawString("TUTAR", font14bold, Brushes.Black, alan2, yazdircentered)
+        e.Graphics.DrawString("TUTAR", fontsutunadi, Brushes.Black, alan2, yazdircentered)
 
         alan2.X = 540
         alan2.Y = aralik
-        e.Graphics.DrawString("AÇIKLAMA", font14bold, Brushes.Black, alan2, yazdircentered)
+        e.Graphics.DrawString("AÇIKLAMA", fontsutunadi, Brushes.Black, alan2, yazdircentered)
 
         aralik = aralik + 20
 
@@ -206,26 +206,26 @@ Partial Public Class frmogrenci
             yazdircentered.Alignment = StringAlignment.Center
             alan4.X = 150
             alan4.Y = aralik
-            e.Graphics.DrawString(m + 1 & ".", font11bold, Brushes.Black, alan4, yazdircentered)
+            e.Graphics.DrawString(m + 1 & ".", fontsatir, Brushes.Black, alan4, yazdircentered)
 
             alan2.X = 240
             alan2.Y = aralik
-            e.Graphics.DrawString(DataGridView1.Rows(m).Cells(1).Value, font11bold, Brushes.Black, alan2, yazdircentered)
+            e.Graphics.DrawString(DataGridView1.Rows(m).Cells(1).Value, fontsatir, Brushes.Black, alan2, yazdircentered)
 
             alan2.X = 390
             alan2.Y = aralik
-            e.Graphics.DrawString(DataGridView1.Rows(m).Cells(2).Value, font11bold, Brushes.Black, alan2, yazdircentered)
+            e.Graphics.DrawString(DataGridView1.Rows(m).Cells(2).Value, fontsatir, Brushes.Black, alan2, yazdircentered)
 
             yazdircentered.Alignment = StringAlignment.Near
             ' The description gets its own 300-wide, left-aligned box so that longer text is not
             ' centred across the column.
             alan5 = New Rectangle(540, aralik, 300, 20)
-            e.Graphics.DrawString(DataGridView1.Rows(m).Cells(3).Value, font11bold, Brushes.Black, alan5, yazdircentered)
+            e.Graphics.DrawString(DataGridView1.Rows(m).Cells(3).Value, fontsatir, Brushes.Black, alan5, yazdircentered)
 
             aralik = aralik + 20
 
         Next
-        font18bold.Dispose() : font14bold.Dispose() : font11bold.Dispose() : yazdircentered.Dispose()
+        fontbaslik.Dispose() : fontsutunadi.Dispose() : fontsatir.Dispose() : yazdircentered.Dispose()
 
     End Sub
 
@@ -271,16 +271,16 @@ Partial Public Class frmogrenci
         Dim toplanankomisyon As Double
         Dim toplankurumoran As Double
 
-        Dim font18bold As New Font("Arial", 12, FontStyle.Bold)
-        Dim font14bold As New Font("Arial", 10, FontStyle.Bold)
-        Dim font11bold As New Font("Arial", 9, FontStyle.Regular)
+        Dim fontbaslik As New Font("Arial", 12, FontStyle.Bold)
+        Dim fontsutunadi As New Font("Arial", 10, FontStyle.Bold)
+        Dim fontsatir As New Font("Arial", 9, FontStyle.Regular)
 
 
         ' PrintDocument1's paper size is used for this title band and the rule below it, so both
         ' documents are assumed to share paper settings.
         alan1 = New Rectangle(0, 30, PrintDocument1.DefaultPageSettings.PaperSize.Width, PrintDocument1.DefaultPageSettings.PaperSize.Height)
         ' Today is rendered with the current culture's date format.
-        e.Graphics.DrawString(txtadi.Text & " " & txtsoyadi.Text & " Adlı Öğrenciye Yapılan Dersler (" & Today & ")", font18bold, Brushes.Black, alan1, yazdircentered)
+        e.Graphics.DrawString(txtadi.Text & " " & txtsoyadi.Text & " Adlı Öğrenciye Yapılan Dersler (" & Today & ")", fontbaslik, Brushes.Black, alan1, yazdircentered)
 
         e.Graphics.DrawLine(Pens.Black, 0, 60, PrintDocument1.DefaultPageSettings.PaperSize.Width, 60)
 
@@ -291,48 +291,48 @@ Partial Public Class frmogrenci
         yukseklik = 18
         alan1 = New Rectangle(sol, ust, 40, yukseklik)
 
-        e.Graphics.DrawString("Sıra", font14bold, Brushes.Black, alan1, yazdircentered)
+        e.Graphics.DrawString("Sıra", fontsutunadi, Brushes.Black, alan1, yazdircentered)
         e.Graphics.DrawRectangle(Pens.Black, alan1)
         sol = sol + 40
 
         alan2 = New Rectangle(sol, ust, 120, yukseklik)
 
-        e.Graphics.DrawString("Tarih", font14bold, Brushes.Black, alan2, yazdircentered)
+        e.Graphics.DrawString("Tarih", fontsutunadi, Brushes.Black, alan2, yazdircentered)
         e.Graphics.DrawRectangle(Pens.Black, alan2)
         sol = sol + 120
 
         alan3 = New Rectangle(sol, ust, 120, yukseklik)
 
-        e.Graphics.DrawString("Ders", font14bold, Brushes.Black, alan3, yazdircentered)
+        e.Graphics.DrawString("Ders", fontsutunadi, Brushes.Black, alan3, yazdircentered)
         e.Graphics.DrawRectangle(Pens.Black, alan3)
         sol = sol + 120
 
         alan4 = New Rectangle(sol, ust, 180, yukseklik)
 
-        e.Graphics.DrawString("Öğretmen", font14bold, Brushes.Black, alan4, yazdircentered)
+        e.Graphics.DrawString("Öğretmen", fontsutunadi, Brushes.Black, alan4, yazdircentered)
         e.Graphics.DrawRectangle(Pens.Black, alan4)
         sol = sol + 180
 
         alan5 = New Rectangle(sol, ust, 80, yukseklik)
 
-        e.Graphics.DrawString("Saat", font14bold, Brushes.Black, alan5, yazdircentered)
+        e.Graphics.DrawString("Saat", fontsutunadi, Brushes.Black, alan5, yazdircentered)
         e.Graphics.DrawRectangle(Pens.Black, alan5)
         sol = sol + 80
 
         alan6 = New Rectangle(sol, ust, 80, yukseklik)
 
-        e.Graphics.DrawString("Ücret", font14bold, Brushes.Black, alan6, yazdircentered)
+        e.Graphics.DrawString("Ücret", fontsutunadi, Brushes.Black, alan6, yazdircentered)
         e.Graphics.DrawRectangle(Pens.Black, alan6)
         sol = sol + 80
 
         alan9 = New Rectangle(sol, ust, 90, yukseklik)
-        e.Graphics.DrawString("Öğretmene", font14bold, Brushes.Black, alan9, yazdircentered)
+        e.Graphics.DrawString("Öğretmene", fontsutunadi, Brushes.Black, alan9, yazdircentered)
         e.Graphics.DrawRectangle(Pens.Black, alan9)
         sol = sol + 90
 
         alan8 = New Rectangle(sol, ust, 90, yukseklik)
 
-        e.Graphics.DrawString("Kuruma", font14bold, Brushes.Black, alan8, yazdircentered)
+        e.Graphics.DrawString("Kuruma", fontsutunadi, Brushes.Black, alan8, yazdircentered)
         e.Graphics.DrawRectangle(Pens.Black, alan8)
         sol = sol + 90
 
@@ -353,7 +353,7 @@ Partial Public Class frmogrenci
 
             e.Graphics.DrawRectangle(Pens.Black, alan1)
             ' sira keeps counting across pages, unlike satir, which restarts at 1 on each page.
-            e.Graphics.DrawString(sira, font11bold, Brushes.Black, alan1, yazdircentered)
+            e.Graphics.DrawString(sira, fontsatir, Brushes.Black, alan1, yazdircentered)
             sol = sol + 40
 
 
@@ -362,45 +362,45 @@ Partial Public Class frmogrenci
             e.Graphics.DrawRectangle(Pens.Black, alan2)
             ' Calling ToString on a cell holding Nothing throws, so every printed column of a row
             ' needs a value.
-            e.Graphics.DrawString(DataGridView3.Rows(i).Cells(1).Value.ToString(), font11bold, Brushes.Black, alan2, yazdircentered)
+            e.Graphics.DrawString(DataGridView3.Rows(i).Cells(1).Value.ToString(), fontsatir, Brushes.Black, alan2, yazdircentered)
             sol = sol + 120
 
 
             alan3 = New Rectangle(sol, ust, 120, 18)
 
             e.Graphics.DrawRectangle(Pens.Black, alan3)
-            e.Graphics.DrawString(DataGridView3.Rows(i).Cells(2).Value.ToString(), font11bold, Brushes.Black, alan3, yazdircentered)
+            e.Graphics.DrawString(DataGridView3.Rows(i).Cells(2).Value.ToString(), fontsatir, Brushes.Black, alan3, yazdircentered)
             sol = sol + 120
 
 
             alan4 = New Rectangle(sol, ust, 180, 18)
 
             e.Graphics.DrawRectangle(Pens.Black, alan4)
-            e.Graphics.DrawString(DataGridView3.Rows(i).Cells(3).Value.ToString(), font11bold, Brushes.Black, alan4, yazdircentered)
+            e.Graphics.DrawString(DataGridView3.Rows(i).Cells(3).Value.ToString(), fontsatir, Brushes.Black, alan4, yazdircentered)
             sol = sol + 180
 
 
             alan5 = New Rectangle(sol, ust, 80, 18)
 
             e.Graphics.DrawRectangle(Pens.Black, alan5)
-            e.Graphics.DrawString(DataGridView3.Rows(i).Cells(4).Value.ToString(), font11bold, Brushes.Black, alan5, yazdircentered)
+            e.Graphics.DrawString(DataGridView3.Rows(i).Cells(4).Value.ToString(), fontsatir, Brushes.Black, alan5, yazdircentered)
             sol = sol + 80
 
             alan6 = New Rectangle(sol, ust, 80, 18)
 
             e.Graphics.DrawRectangle(Pens.Black, alan6)
-            e.Graphics.DrawString(DataGridView3.Rows(i).Cells(5).Value.ToString(), font11bold, Brushes.Black, alan6, yazdircentered)
+            e.Graphics.DrawString(DataGridView3.Rows(i).Cells(5).Value.ToString(), fontsatir, Brushes.Black, alan6, yazdircentered)
             sol = sol + 80
 
             alan9 = New Rectangle(sol, ust, 90, 18)
             e.Graphics.DrawRectangle(Pens.Black, alan9)
-            e.Graphics.DrawString(DataGridView3.Rows(i).Cells(6).Value.ToString(), font11bold, Brushes.Black, alan9, yazdircentered)
+            e.Graphics.DrawString(DataGridView3.Rows(i).Cells(6).Value.ToString(), fontsatir, Brushes.Black, alan9, yazdircentered)
             sol = sol + 90
 
             alan8 = New Rectangle(sol, ust, 90, 18)
 
             e.Graphics.DrawRectangle(Pens.Black, alan8)
-            e.Graphics.DrawString(DataGridView3.Rows(i).Cells(7).Value.ToString(), font11bold, Brushes.Black, alan8, yazdircentered)
+            e.Graphics.DrawString(DataGridView3.Rows(i).Cells(7).Value.ToString(), fontsatir, Brushes.Black, alan8, yazdircentered)
             sol = sol + 90
 
 
@@ -418,7 +418,7 @@ Partial Public Class frmogrenci
                 ' next PrintPage call resumes from dgsatirno.
                 e.HasMorePages = True
                 satir = 1
-                font18bold.Dispose() : font14bold.Dispose() : font11bold.Dispose() : yazdircentered.Dispose()
+                fontbaslik.Dispose() : fontsutunadi.Dispose() : fontsatir.Dispose() : yazdircentered.Dispose()
                 Exit Sub
 
             Else
@@ -446,28 +446,28 @@ Partial Public Class frmogrenci
         ' own columns.
         sol = sol - 520
         alan4 = New Rectangle(sol, ust, 180, 18)
-        e.Graphics.DrawString("Toplam: ", font14bold, Brushes.Black, alan4, yazdircentered)
+        e.Graphics.DrawString("Toplam: ", fontsutunadi, Brushes.Black, alan4, yazdircentered)
         e.Graphics.DrawRectangle(Pens.Black, alan4)
         sol = sol + 180
 
         alan5 = New Rectangle(sol, ust, 80, 18)
         e.Graphics.DrawRectangle(Pens.Black, alan5)
-        e.Graphics.DrawString(saatsayisi & " SAAT", font14bold, Brushes.Black, alan5, yazdircentered)
+        e.Graphics.DrawString(saatsayisi & " SAAT", fontsutunadi, Brushes.Black, alan5, yazdircentered)
         sol = sol + 80
 
         alan6 = New Rectangle(sol, ust, 80, 18)
         e.Graphics.DrawRectangle(Pens.Black, alan6)
-        e.Graphics.DrawString(toplamucret & " TL", font14bold, Brushes.Black, alan6, yazdircentered)
+        e.Graphics.DrawString(toplamucret & " TL", fontsutunadi, Brushes.Black, alan6, yazdircentered)
         sol = sol + 80
 
         alan9 = New Rectangle(sol, ust, 90, 18)
         e.Graphics.DrawRectangle(Pens.Black, alan9)
-        e.Graphics.DrawString(toplanankomisyon & " TL", font14bold, Brushes.Black, alan9, yazdircentered)
+        e.Graphics.DrawString(toplanankomisyon & " TL", fontsutunadi, Brushes.Black, alan9, yazdircentered)
         sol = sol + 90
 
         alan8 = New Rectangle(sol, ust, 90, 18)
         e.Graphics.DrawRectangle(Pens.Black, alan8)
-        e.Graphics.DrawString(toplankurumoran & " TL", font14bold, Brushes.Black, alan8, yazdircentered)
+        e.Graphics.DrawString(toplankurumoran & " TL", fontsutunadi, Brushes.Black, alan8, yazdircentered)
         sol = sol + 90
 
         sol = 15
@@ -478,7 +478,7 @@ Partial Public Class frmogrenci
         yazdircentered.Alignment = StringAlignment.Far
         alan7 = New Rectangle(sol, ust, 800, 18)
 
-        e.Graphics.DrawString(lblistatistik.Text, font11bold, Brushes.Black, alan7, yazdircentered)
+        e.Graphics.DrawString(lblistatistik.Text, fontsatir, Brushes.Black, alan7, yazdircentered)
         sol = sol + 800
 
         ' Resetting after the last page lets the preview's print button run the report again from
@@ -486,7 +486,7 @@ Partial Public Class frmogrenci
         dgsatirno = 0
         satir = 1
         sira = 1
-        font18bold.Dispose() : font14bold.Dispose() : font11bold.Dispose() : yazdircentered.Dispose()
+        fontbaslik.Dispose() : fontsutunadi.Dispose() : fontsatir.Dispose() : yazdircentered.Dispose()
 
     End Sub
 End Class
