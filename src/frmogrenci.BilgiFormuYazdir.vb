@@ -11,11 +11,11 @@ Partial Public Class frmogrenci
         Dim String_Format As New StringFormat
         String_Format.Alignment = StringAlignment.Center
 
-        Dim kenar1 As Integer
-        kenar1 = 30
+        Dim ust As Integer
+        ust = 30
         Dim kenar As Integer = 15
 
-        Dim genislik As Integer = 25
+        Dim yukseklik As Integer = 25
         Dim yazirect As Rectangle
         String_Format.LineAlignment = StringAlignment.Center
 
@@ -25,88 +25,88 @@ Partial Public Class frmogrenci
         Dim font3 As New Font("Arial", 8, FontStyle.Regular)
         Dim font4 As New Font("Arial", 8, FontStyle.Bold)
 
-        yazirect = New Rectangle(0, kenar1, PrintDocument1.DefaultPageSettings.PaperSize.Width, genislik)
+        yazirect = New Rectangle(0, ust, PrintDocument1.DefaultPageSettings.PaperSize.Width, yukseklik)
         e.Graphics.DrawString("Öğrenci Bilgi Formu (" & Today & ")", font, Brushes.Black, yazirect, String_Format)
-        kenar1 = kenar1 + genislik
-        e.Graphics.DrawLine(Pens.Black, 0, kenar1, PrintDocument1.DefaultPageSettings.PaperSize.Width, kenar1)
+        ust = ust + yukseklik
+        e.Graphics.DrawLine(Pens.Black, 0, ust, PrintDocument1.DefaultPageSettings.PaperSize.Width, ust)
         String_Format.Alignment = StringAlignment.Near
 
-        genislik = 18
-        kenar1 = kenar1 + genislik
+        yukseklik = 18
+        ust = ust + yukseklik
         Dim yazirect1 As Rectangle
-        yazirect1 = New Rectangle(kenar, kenar1, 130, genislik)
+        yazirect1 = New Rectangle(kenar, ust, 130, yukseklik)
         e.Graphics.DrawString("ADI", font1, Brushes.Black, yazirect1, String_Format)
         kenar = kenar + 130
         Dim yazirect2 As Rectangle
-        yazirect2 = New Rectangle(kenar, kenar1, 150, genislik)
+        yazirect2 = New Rectangle(kenar, ust, 150, yukseklik)
         e.Graphics.DrawString(": " & txtadi.Text, font2, Brushes.Black, yazirect2, String_Format)
         kenar = kenar + 150
-        kenar1 = kenar1 + genislik
+        ust = ust + yukseklik
 
         kenar = 15
         Dim yazirect3 As Rectangle
-        yazirect3 = New Rectangle(kenar, kenar1, 130, genislik)
+        yazirect3 = New Rectangle(kenar, ust, 130, yukseklik)
         e.Graphics.DrawString("SOYADI", font1, Brushes.Black, yazirect3, String_Format)
         kenar = kenar + 130
         Dim yazirect4 As Rectangle
-        yazirect4 = New Rectangle(kenar, kenar1, 150, genislik)
+        yazirect4 = New Rectangle(kenar, ust, 150, yukseklik)
         e.Graphics.DrawString(": " & txtsoyadi.Text, font2, Brushes.Black, yazirect4, String_Format)
         kenar = kenar + 150
-        kenar1 = kenar1 + genislik
+        ust = ust + yukseklik
 
 
         kenar = 15
         Dim yazirect10 As Rectangle
-        yazirect10 = New Rectangle(kenar, kenar1, 130, genislik)
+        yazirect10 = New Rectangle(kenar, ust, 130, yukseklik)
         e.Graphics.DrawString("SINIFI", font1, Brushes.Black, yazirect10, String_Format)
         kenar = kenar + 130
         Dim yazirect11 As Rectangle
-        yazirect11 = New Rectangle(kenar, kenar1, 150, genislik)
+        yazirect11 = New Rectangle(kenar, ust, 150, yukseklik)
         e.Graphics.DrawString(": " & cmbsinifi.Text, font2, Brushes.Black, yazirect11, String_Format)
         kenar = kenar + 150
-        kenar1 = kenar1 + genislik
+        ust = ust + yukseklik
 
 
         kenar = 15
         Dim yazirect5 As Rectangle
-        yazirect5 = New Rectangle(kenar, kenar1, 130, genislik)
+        yazirect5 = New Rectangle(kenar, ust, 130, yukseklik)
         e.Graphics.DrawString("TELEFONU", font1, Brushes.Black, yazirect5, String_Format)
         kenar = kenar + 130
         Dim yazirect6 As Rectangle
-        yazirect6 = New Rectangle(kenar, kenar1, 150, genislik)
+        yazirect6 = New Rectangle(kenar, ust, 150, yukseklik)
         e.Graphics.DrawString(": " & txttelefonu.Text, font2, Brushes.Black, yazirect6, String_Format)
         kenar = kenar + 150
-        kenar1 = kenar1 + genislik
+        ust = ust + yukseklik
 
 
         kenar = 15
         Dim yazirect16 As Rectangle
-        yazirect16 = New Rectangle(kenar, kenar1, 130, genislik)
+        yazirect16 = New Rectangle(kenar, ust, 130, yukseklik)
         e.Graphics.DrawString("VELİSİ", font1, Brushes.Black, yazirect16, String_Format)
         kenar = kenar + 130
         Dim yazirect17 As Rectangle
-        yazirect17 = New Rectangle(kenar, kenar1, 150, genislik)
+        yazirect17 = New Rectangle(kenar, ust, 150, yukseklik)
         e.Graphics.DrawString(": " & txtvelisi.Text, font2, Brushes.Black, yazirect17, String_Format)
         kenar = kenar + 150
-        kenar1 = kenar1 + genislik
+        ust = ust + yukseklik
 
 
         kenar = 15
         Dim yazirect18 As Rectangle
-        yazirect18 = New Rectangle(kenar, kenar1, 130, genislik)
+        yazirect18 = New Rectangle(kenar, ust, 130, yukseklik)
         e.Graphics.DrawString("VELİ TELEFONU", font1, Brushes.Black, yazirect18, String_Format)
         kenar = kenar + 130
         Dim yazirect19 As Rectangle
-        yazirect19 = New Rectangle(kenar, kenar1, 150, genislik)
+        yazirect19 = New Rectangle(kenar, ust, 150, yukseklik)
         e.Graphics.DrawString(": " & txtvelitelefonu.Text, font2, Brushes.Black, yazirect19, String_Format)
         kenar = kenar + 150
 
         ' Back to 73, the y of the first left-column row (30 + 25 + 18), so the address and money
         ' block forms a second column at x 320 beside the personal details.
-        kenar1 = 73
+        ust = 73
         kenar = 320
         Dim yazirect7 As Rectangle
-        yazirect7 = New Rectangle(kenar, kenar1, 130, genislik)
+        yazirect7 = New Rectangle(kenar, ust, 130, yukseklik)
         e.Graphics.DrawString("ADRESİ", font1, Brushes.Black, yazirect7, String_Format)
         kenar = kenar + 130
 
@@ -115,53 +115,53 @@ Partial Public Class frmogrenci
         ' centred.
         String_Format.LineAlignment = StringAlignment.Near
         Dim yazirect8 As Rectangle
-        yazirect8 = New Rectangle(kenar, kenar1, 360, genislik * 3)
+        yazirect8 = New Rectangle(kenar, ust, 360, yukseklik * 3)
         e.Graphics.DrawString(": " & txtadresi.Text, font2, Brushes.Black, yazirect8, String_Format)
         kenar = kenar + 360
         String_Format.LineAlignment = StringAlignment.Center
 
         ' Skips all three address rows, so the fee line lines up with the TELEFONU row at y 127.
-        kenar1 = kenar1 + genislik * 3
+        ust = ust + yukseklik * 3
 
         kenar = 320
         Dim yazirect13 As Rectangle
-        yazirect13 = New Rectangle(kenar, kenar1, 130, genislik)
+        yazirect13 = New Rectangle(kenar, ust, 130, yukseklik)
         e.Graphics.DrawString("HİZMET ÜCRETİ", font1, Brushes.Black, yazirect13, String_Format)
         kenar = kenar + 130
         Dim yazirect14 As Rectangle
-        yazirect14 = New Rectangle(kenar, kenar1, 360, genislik)
+        yazirect14 = New Rectangle(kenar, ust, 360, yukseklik)
         e.Graphics.DrawString(": " & txttoplamucret.Text, font2, Brushes.Black, yazirect14, String_Format)
         kenar = kenar + 360
-        kenar1 = kenar1 + genislik
+        ust = ust + yukseklik
 
         kenar = 320
         Dim yazirect9 As Rectangle
-        yazirect9 = New Rectangle(kenar, kenar1, 130, genislik)
+        yazirect9 = New Rectangle(kenar, ust, 130, yukseklik)
         e.Graphics.DrawString("TOPLAM ALINAN", font1, Brushes.Black, yazirect9, String_Format)
         kenar = kenar + 130
         Dim yazirect15 As Rectangle
-        yazirect15 = New Rectangle(kenar, kenar1, 360, genislik)
+        yazirect15 = New Rectangle(kenar, ust, 360, yukseklik)
         e.Graphics.DrawString(": " & txttoplamalinan.Text, font2, Brushes.Black, yazirect15, String_Format)
         kenar = kenar + 360
-        kenar1 = kenar1 + genislik
+        ust = ust + yukseklik
 
         kenar = 320
         Dim yazirect20 As Rectangle
-        yazirect20 = New Rectangle(kenar, kenar1, 130, genislik)
+        yazirect20 = New Rectangle(kenar, ust, 130, yukseklik)
         e.Graphics.DrawString("TOPLAM KALAN", font1, Brushes.Black, yazirect20, String_Format)
         kenar = kenar + 130
         Dim yazirect21 As Rectangle
-        yazirect21 = New Rectangle(kenar, kenar1, 360, genislik)
+        yazirect21 = New Rectangle(kenar, ust, 360, yukseklik)
         e.Graphics.DrawString(": " & txttoplamkalan.Text, font1, Brushes.Black, yazirect21, String_Format)
         kenar = kenar + 360
 
         kenar = 15
         ' Leaves one empty row below TOPLAM KALAN (163) and puts the table headings at y 199.
-        kenar1 = kenar1 + genislik * 2
+        ust = ust + yukseklik * 2
         String_Format.Alignment = StringAlignment.Center
 
         Dim yazirect12 As Rectangle
-        yazirect12 = New Rectangle(kenar, kenar1, 368, genislik)
+        yazirect12 = New Rectangle(kenar, ust, 368, yukseklik)
         e.Graphics.DrawString("Öğrencinin Aldığı Dersler", font1, Brushes.Black, yazirect12, String_Format)
         e.Graphics.DrawRectangle(Pens.Black, yazirect12)
 
@@ -171,42 +171,42 @@ Partial Public Class frmogrenci
 
         If ilksayfa = 1 Then
             Dim yazirect44 As Rectangle
-            yazirect44 = New Rectangle(kenar, kenar1, 388, genislik)
+            yazirect44 = New Rectangle(kenar, ust, 388, yukseklik)
             e.Graphics.DrawString("Alınan Ödemeler", font1, Brushes.Black, yazirect44, String_Format)
             e.Graphics.DrawRectangle(Pens.Black, yazirect44)
         End If
         kenar = 15
-        kenar1 = kenar1 + genislik
+        ust = ust + yukseklik
 
         ' These header rectangles are reused as the row cells below, so each column keeps its
         ' header's width. Rectangle is a structure, so moving X and Y changes only this local
         ' copy.
         Dim yazirect2a As Rectangle
-        yazirect2a = New Rectangle(kenar, kenar1, 30, genislik)
+        yazirect2a = New Rectangle(kenar, ust, 30, yukseklik)
         e.Graphics.DrawString("Sr.", font1, Brushes.Black, yazirect2a, String_Format)
         e.Graphics.DrawRectangle(Pens.Black, yazirect2a)
 
         kenar = kenar + 30
         Dim yazirect2b As Rectangle
-        yazirect2b = New Rectangle(kenar, kenar1, 80, genislik)
+        yazirect2b = New Rectangle(kenar, ust, 80, yukseklik)
         e.Graphics.DrawString("Tarih", font1, Brushes.Black, yazirect2b, String_Format)
         e.Graphics.DrawRectangle(Pens.Black, yazirect2b)
 
         kenar = kenar + 80
         Dim yazirect2c As Rectangle
-        yazirect2c = New Rectangle(kenar, kenar1, 120, genislik)
+        yazirect2c = New Rectangle(kenar, ust, 120, yukseklik)
         e.Graphics.DrawString("Ders", font1, Brushes.Black, yazirect2c, String_Format)
         e.Graphics.DrawRectangle(Pens.Black, yazirect2c)
 
         kenar = kenar + 120
         Dim yazirect2d As Rectangle
-        yazirect2d = New Rectangle(kenar, kenar1, 69, genislik)
+        yazirect2d = New Rectangle(kenar, ust, 69, yukseklik)
         e.Graphics.DrawString("Saat", font1, Brushes.Black, yazirect2d, String_Format)
         e.Graphics.DrawRectangle(Pens.Black, yazirect2d)
 
         kenar = kenar + 69
         Dim yazirect2e As Rectangle
-        yazirect2e = New Rectangle(kenar, kenar1, 69, genislik)
+        yazirect2e = New Rectangle(kenar, ust, 69, yukseklik)
         e.Graphics.DrawString("Ücret", font1, Brushes.Black, yazirect2e, String_Format)
         e.Graphics.DrawRectangle(Pens.Black, yazirect2e)
 
@@ -214,30 +214,30 @@ Partial Public Class frmogrenci
             kenar = 418
 
             Dim yazirect4b As Rectangle
-            yazirect4b = New Rectangle(kenar, kenar1, 30, genislik)
+            yazirect4b = New Rectangle(kenar, ust, 30, yukseklik)
             e.Graphics.DrawString("Sr.", font1, Brushes.Black, yazirect4b, String_Format)
             e.Graphics.DrawRectangle(Pens.Black, yazirect4b)
 
             kenar = kenar + 30
             Dim yazirect4c As Rectangle
-            yazirect4c = New Rectangle(kenar, kenar1, 80, genislik)
+            yazirect4c = New Rectangle(kenar, ust, 80, yukseklik)
             e.Graphics.DrawString("Tarih", font1, Brushes.Black, yazirect4c, String_Format)
             e.Graphics.DrawRectangle(Pens.Black, yazirect4c)
 
             kenar = kenar + 80
             Dim yazirect4a As Rectangle
-            yazirect4a = New Rectangle(kenar, kenar1, 70, genislik)
+            yazirect4a = New Rectangle(kenar, ust, 70, yukseklik)
             e.Graphics.DrawString("Tutar", font1, Brushes.Black, yazirect4a, String_Format)
             e.Graphics.DrawRectangle(Pens.Black, yazirect4a)
 
             kenar = kenar + 70
             Dim yazirect4d As Rectangle
-            yazirect4d = New Rectangle(kenar, kenar1, 208, genislik)
+            yazirect4d = New Rectangle(kenar, ust, 208, yukseklik)
             e.Graphics.DrawString("Açıklama", font1, Brushes.Black, yazirect4d, String_Format)
             e.Graphics.DrawRectangle(Pens.Black, yazirect4d)
 
             kenar = kenar + 208
-            kenar1 = kenar1 + genislik
+            ust = ust + yukseklik
 
             Dim say As Integer = 1
             Dim toplam As Double = 0.0
@@ -247,14 +247,14 @@ Partial Public Class frmogrenci
                 String_Format.Alignment = StringAlignment.Center
                 kenar = 418
                 yazirect4b.X = kenar
-                yazirect4b.Y = kenar1
+                yazirect4b.Y = ust
                 e.Graphics.DrawRectangle(Pens.Black, yazirect4b)
 
                 e.Graphics.DrawString(say, font2, Brushes.Black, yazirect4b, String_Format)
 
                 kenar = kenar + 30
                 yazirect4c.X = kenar
-                yazirect4c.Y = kenar1
+                yazirect4c.Y = ust
                 e.Graphics.DrawRectangle(Pens.Black, yazirect4c)
                 ' Cells 1 to 3 of each payment row must hold a value, because ToString on Nothing
                 ' throws.
@@ -262,19 +262,19 @@ Partial Public Class frmogrenci
 
                 kenar = kenar + 80
                 yazirect4a.X = kenar
-                yazirect4a.Y = kenar1
+                yazirect4a.Y = ust
                 e.Graphics.DrawRectangle(Pens.Black, yazirect4a)
                 e.Graphics.DrawString(DataGridView1.Rows(i).Cells(2).Value.ToString(), font3, Brushes.Black, yazirect4a, String_Format)
 
                 kenar = kenar + 70
                 String_Format.Alignment = StringAlignment.Near
                 yazirect4d.X = kenar
-                yazirect4d.Y = kenar1
+                yazirect4d.Y = ust
                 e.Graphics.DrawRectangle(Pens.Black, yazirect4d)
                 e.Graphics.DrawString(DataGridView1.Rows(i).Cells(3).Value.ToString(), font3, Brushes.Black, yazirect4d, String_Format)
 
                 kenar = kenar + 208
-                kenar1 = kenar1 + genislik
+                ust = ust + yukseklik
                 say = say + 1
 
                 ' The Tutar cell must read as a number followed by " TL". Anything CDbl cannot
@@ -289,12 +289,12 @@ Partial Public Class frmogrenci
             ' at 528.
             kenar = kenar - 50 - 308
             yazirect4c.X = kenar
-            yazirect4c.Y = kenar1
+            yazirect4c.Y = ust
             e.Graphics.DrawRectangle(Pens.Black, yazirect4c)
             e.Graphics.DrawString("Toplam :", font1, Brushes.Black, yazirect4c, String_Format)
             kenar = kenar + 80
             yazirect4a.X = kenar
-            yazirect4a.Y = kenar1
+            yazirect4a.Y = ust
             e.Graphics.DrawRectangle(Pens.Black, yazirect4a)
             e.Graphics.DrawString(toplam & " TL", font4, Brushes.Black, yazirect4a, String_Format)
 
@@ -304,43 +304,43 @@ Partial Public Class frmogrenci
         kenar = 15
         ' 235 is the row just below the column headers: the table heading at 199 plus two 18-unit
         ' rows. The payment rows also start at this y.
-        kenar1 = 235
+        ust = 235
 
         For i As Integer = dgsatirno To DataGridView3.RowCount - 1
             kenar = 15
             yazirect2a.X = kenar
-            yazirect2a.Y = kenar1
+            yazirect2a.Y = ust
             e.Graphics.DrawRectangle(Pens.Black, yazirect2a)
             e.Graphics.DrawString(sira, font2, Brushes.Black, yazirect2a, String_Format)
 
             kenar = kenar + 30
             yazirect2b.X = kenar
-            yazirect2b.Y = kenar1
+            yazirect2b.Y = ust
             e.Graphics.DrawRectangle(Pens.Black, yazirect2b)
             e.Graphics.DrawString(DataGridView3.Rows(i).Cells(1).Value.ToString, font3, Brushes.Black, yazirect2b, String_Format)
 
             kenar = kenar + 80
             yazirect2c.X = kenar
-            yazirect2c.Y = kenar1
+            yazirect2c.Y = ust
             e.Graphics.DrawRectangle(Pens.Black, yazirect2c)
             e.Graphics.DrawString(DataGridView3.Rows(i).Cells(2).Value.ToString, font3, Brushes.Black, yazirect2c, String_Format)
 
             kenar = kenar + 120
             yazirect2d.X = kenar
-            yazirect2d.Y = kenar1
+            yazirect2d.Y = ust
             e.Graphics.DrawRectangle(Pens.Black, yazirect2d)
             e.Graphics.DrawString(DataGridView3.Rows(i).Cells(4).Value.ToString, font3, Brushes.Black, yazirect2d, String_Format)
 
             kenar = kenar + 69
             yazirect2e.X = kenar
-            yazirect2e.Y = kenar1
+            yazirect2e.Y = ust
             e.Graphics.DrawRectangle(Pens.Black, yazirect2e)
             e.Graphics.DrawString(DataGridView3.Rows(i).Cells(5).Value.ToString, font3, Brushes.Black, yazirect2e, String_Format)
 
             kenar = kenar + 69
             sira = sira + 1
 
-            kenar1 = kenar1 + genislik
+            ust = ust + yukseklik
             dgsatirno = dgsatirno + 1
             satir = satir + 1
 
@@ -386,20 +386,20 @@ Partial Public Class frmogrenci
         End If
 
         yazirect2c.X = kenar
-        yazirect2c.Y = kenar1
+        yazirect2c.Y = ust
 
         e.Graphics.DrawRectangle(Pens.Black, yazirect2c)
         e.Graphics.DrawString("Toplam :", font1, Brushes.Black, yazirect2c, String_Format)
 
         kenar = kenar + 120
         yazirect2d.X = kenar
-        yazirect2d.Y = kenar1
+        yazirect2d.Y = ust
         e.Graphics.DrawRectangle(Pens.Black, yazirect2d)
         e.Graphics.DrawString(toplam1 & " SAAT", font4, Brushes.Black, yazirect2d, String_Format)
 
         kenar = kenar + 69
         yazirect2e.X = kenar
-        yazirect2e.Y = kenar1
+        yazirect2e.Y = ust
         e.Graphics.DrawRectangle(Pens.Black, yazirect2e)
         e.Graphics.DrawString(toplam2 & " TL", font4, Brushes.Black, yazirect2e, String_Format)
 
