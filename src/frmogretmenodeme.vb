@@ -27,11 +27,11 @@ Public Class frmogretmenodeme
         ' conn is reused for the next ExecuteReader, which needs this reader closed first.
         dr.Close()
         Dim sayac As Integer
-        Dim t As Double = 0
-        Dim t1 As Double = 0
+        Dim odenen As Double = 0
+        Dim hakedis As Double = 0
         For sayac = 0 To DataGridView3.RowCount - 1
-            t1 = 0
-            t = 0
+            hakedis = 0
+            odenen = 0
             ' OLE DB parameters are positional, so the "?" name is ignored and only the order
             ' counts.
             cmd1.CommandText = "select sum(alnogretmene) as toplam from tblalinandersler where alnogretmenid=?"
@@ -43,9 +43,9 @@ Public Class frmogretmenodeme
             ' SUM over no matching rows yields DBNull, which CDbl rejects, so a teacher with no
             ' lessons counts as 0.
             Try
-                t1 = CDbl(dr.Item("toplam"))
+                hakedis = CDbl(dr.Item("toplam"))
             Catch ex As Exception
-                t1 = 0
+                hakedis = 0
             End Try
             dr.Close()
             cmd1.CommandText = "select sum(alntutar) as alinan from tblogretmenodeme where alnogretmenid=?"
@@ -54,14 +54,14 @@ Public Class frmogretmenodeme
             dr = cmd1.ExecuteReader()
             dr.Read()
             Try
-                t = CDbl(dr.Item("alinan"))
+                odenen = CDbl(dr.Item("alinan"))
             Catch ex As Exception
-                t = 0
+                odenen = 0
             End Try
             dr.Close()
-            DataGridView3.Rows(sayac).Cells(4).Value = t1 - t
+            DataGridView3.Rows(sayac).Cells(4).Value = hakedis - odenen
             ' Settled teachers stay in the grid but are hidden.
-            If t1 - t = 0 Then
+            If hakedis - odenen = 0 Then
                 DataGridView3.Rows(sayac).Visible = False
             End If
         Next
@@ -126,91 +126,91 @@ Public Class frmogretmenodeme
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim fmt As New StringFormat()
         fmt.Alignment = StringAlignment.Center
-        Dim font8b As New Font("Arial", 12, FontStyle.Bold)
-        Dim fontb As New Font("Arial", 10, FontStyle.Bold)
-        Dim font8 As New Font("Arial", 9, FontStyle.Regular)
-        Dim wpic As Integer
+        Dim fontbaslik As New Font("Arial", 12, FontStyle.Bold)
+        Dim fontsutunadi As New Font("Arial", 10, FontStyle.Bold)
+        Dim fontsatir As New Font("Arial", 9, FontStyle.Regular)
+        Dim ust As Integer
         Dim rect As New Rectangle(0, 30, PrintDocument1.DefaultPageSettings.PaperSize.Width, PrintDocument1.DefaultPageSettings.PaperSize.Height)
-        e.Graphics.DrawString("Öğretmen Ödenecek Listesi" & " (" & Today & ")", font8b, Brushes.Black, rect, fmt)
+        e.Graphics.DrawString("Öğretmen Ödenecek Listesi" & " (" & Today & ")", fontbaslik, Brushes.Black, rect, fmt)
         e.Graphics.DrawLine(Pens.Black, 0, 60, PrintDocument1.DefaultPageSettings.PaperSize.Width, 60)
         fmt.Alignment = StringAlignment.Center
-        wpic = 70
-        Dim ust As Integer
+        ust = 70
+        Dim sol As Integer
         Dim yukseklik As Integer = 18
         Dim Rectangle1 As Rectangle
         Dim Rectangle2 As Rectangle
         Dim Rectangle3 As Rectangle
         Dim Rectangle4 As Rectangle
         Dim Rectangle5 As Rectangle
-        ust = 50
+        sol = 50
         ' Column widths 40, 210, 150, 120 and 165 start at x=50, so the table spans x 50 to 735;
         ' the data rows reuse these rectangles.
-        Rectangle1 = New Rectangle(ust, wpic, 40, yukseklik)
-        e.Graphics.DrawString("Sıra", fontb, Brushes.Black, Rectangle1, fmt)
+        Rectangle1 = New Rectangle(sol, ust, 40, yukseklik)
+        e.Graphics.DrawString("Sıra", fontsutunadi, Brushes.Black, Rectangle1, fmt)
         e.Graphics.DrawRectangle(Pens.Black, Rectangle1)
-        ust = ust + 40
+        sol = sol + 40
 
-        Rectangle2 = New Rectangle(ust, wpic, 210, yukseklik)
-        e.Graphics.DrawString("Öğretmen Adı Soyadı", fontb, Brushes.Black, Rectangle2, fmt)
+        Rectangle2 = New Rectangle(sol, ust, 210, yukseklik)
+        e.Graphics.DrawString("Öğretmen Adı Soyadı", fontsutunadi, Brushes.Black, Rectangle2, fmt)
         e.Graphics.DrawRectangle(Pens.Black, Rectangle2)
-        ust = ust + 210
+        sol = sol + 210
 
-        Rectangle3 = New Rectangle(ust, wpic, 150, yukseklik)
-        e.Graphics.DrawString("Branşı", fontb, Brushes.Black, Rectangle3, fmt)
+        Rectangle3 = New Rectangle(sol, ust, 150, yukseklik)
+        e.Graphics.DrawString("Branşı", fontsutunadi, Brushes.Black, Rectangle3, fmt)
         e.Graphics.DrawRectangle(Pens.Black, Rectangle3)
-        ust = ust + 150
+        sol = sol + 150
 
-        Rectangle4 = New Rectangle(ust, wpic, 120, yukseklik)
-        e.Graphics.DrawString("Telefonu", fontb, Brushes.Black, Rectangle4, fmt)
+        Rectangle4 = New Rectangle(sol, ust, 120, yukseklik)
+        e.Graphics.DrawString("Telefonu", fontsutunadi, Brushes.Black, Rectangle4, fmt)
         e.Graphics.DrawRectangle(Pens.Black, Rectangle4)
-        ust = ust + 120
+        sol = sol + 120
 
-        Rectangle5 = New Rectangle(ust, wpic, 165, yukseklik)
-        e.Graphics.DrawString("Ödenecek", fontb, Brushes.Black, Rectangle5, fmt)
+        Rectangle5 = New Rectangle(sol, ust, 165, yukseklik)
+        e.Graphics.DrawString("Ödenecek", fontsutunadi, Brushes.Black, Rectangle5, fmt)
         e.Graphics.DrawRectangle(Pens.Black, Rectangle5)
-        ust = ust + 165
+        sol = sol + 165
 
-        wpic += yukseklik
-        Dim gelir2 As Double = 0
+        ust += yukseklik
+        Dim toplam As Double = 0
         Dim sayac4 As Integer
         For sayac4 = dgsatirno To DataGridView3.RowCount - 1
             ' Hidden zero-balance rows are still in the grid and in RowCount, so they are skipped
             ' here by value rather than by Visible.
             If CDbl(Replace(DataGridView3.Rows(sayac4).Cells(4).Value, " TL", "")) <> 0 Then
-                ust = 50
-                Rectangle1.X = ust
-                Rectangle1.Y = wpic
+                sol = 50
+                Rectangle1.X = sol
+                Rectangle1.Y = ust
                 e.Graphics.DrawRectangle(Pens.Black, Rectangle1)
-                e.Graphics.DrawString(sira, font8, Brushes.Black, Rectangle1, fmt)
-                ust = ust + 40
+                e.Graphics.DrawString(sira, fontsatir, Brushes.Black, Rectangle1, fmt)
+                sol = sol + 40
 
-                Rectangle2.X = ust
-                Rectangle2.Y = wpic
-                e.Graphics.DrawString(DataGridView3.Rows(sayac4).Cells(1).Value.ToString, font8, Brushes.Black, Rectangle2, fmt)
+                Rectangle2.X = sol
+                Rectangle2.Y = ust
+                e.Graphics.DrawString(DataGridView3.Rows(sayac4).Cells(1).Value.ToString, fontsatir, Brushes.Black, Rectangle2, fmt)
                 e.Graphics.DrawRectangle(Pens.Black, Rectangle2)
-                ust = ust + 210
+                sol = sol + 210
 
-                Rectangle3.X = ust
-                Rectangle3.Y = wpic
-                e.Graphics.DrawString(DataGridView3.Rows(sayac4).Cells(2).Value.ToString, font8, Brushes.Black, Rectangle3, fmt)
+                Rectangle3.X = sol
+                Rectangle3.Y = ust
+                e.Graphics.DrawString(DataGridView3.Rows(sayac4).Cells(2).Value.ToString, fontsatir, Brushes.Black, Rectangle3, fmt)
                 e.Graphics.DrawRectangle(Pens.Black, Rectangle3)
-                ust = ust + 150
+                sol = sol + 150
 
-                Rectangle4.X = ust
-                Rectangle4.Y = wpic
-                e.Graphics.DrawString(DataGridView3.Rows(sayac4).Cells(3).Value.ToString, font8, Brushes.Black, Rectangle4, fmt)
+                Rectangle4.X = sol
+                Rectangle4.Y = ust
+                e.Graphics.DrawString(DataGridView3.Rows(sayac4).Cells(3).Value.ToString, fontsatir, Brushes.Black, Rectangle4, fmt)
                 e.Graphics.DrawRectangle(Pens.Black, Rectangle4)
-                ust = ust + 120
+                sol = sol + 120
 
-                Rectangle5.X = ust
-                Rectangle5.Y = wpic
-                e.Graphics.DrawString(DataGridView3.Rows(sayac4).Cells(4).Value.ToString, font8, Brushes.Black, Rectangle5, fmt)
+                Rectangle5.X = sol
+                Rectangle5.Y = ust
+                e.Graphics.DrawString(DataGridView3.Rows(sayac4).Cells(4).Value.ToString, fontsatir, Brushes.Black, Rectangle5, fmt)
                 e.Graphics.DrawRectangle(Pens.Black, Rectangle5)
-                ust = ust + 165
+                sol = sol + 165
 
                 sira += 1
 
-                wpic += yukseklik
+                ust += yukseklik
                 ' The next page starts at the grid row after the last one drawn.
                 dgsatirno = sayac4 + 1
                 satir = satir + 1
@@ -219,7 +219,7 @@ Public Class frmogretmenodeme
                 If satir = 58 Then
                     e.HasMorePages = True
                     satir = 1
-                    font8b.Dispose() : fontb.Dispose() : font8.Dispose() : fmt.Dispose()
+                    fontbaslik.Dispose() : fontsutunadi.Dispose() : fontsatir.Dispose() : fmt.Dispose()
                     Exit Sub
                 Else
                     e.HasMorePages = False
@@ -231,27 +231,27 @@ Public Class frmogretmenodeme
         ' just those on this page.
         For sayac4 = 0 To DataGridView3.RowCount - 1
             If CDbl(Replace(DataGridView3.Rows(sayac4).Cells(4).Value, " TL", "")) <> 0 Then
-                gelir2 = gelir2 + CDbl(Replace(DataGridView3.Rows(sayac4).Cells(4).Value, " TL", ""))
+                toplam = toplam + CDbl(Replace(DataGridView3.Rows(sayac4).Cells(4).Value, " TL", ""))
             End If
         Next
-        ' After a full row (or the header), ust is 50+40+210+150+120+165 = 735; minus 285 gives
+        ' After a full row (or the header), sol is 50+40+210+150+120+165 = 735; minus 285 gives
         ' 450, the Telefonu column's x, so the label sits under Telefonu and the sum under
         ' Ödenecek.
-        ust = ust - 285
-        Rectangle4.X = ust
-        Rectangle4.Y = wpic
-        e.Graphics.DrawString("Toplam: ", fontb, Brushes.Black, Rectangle4, fmt)
+        sol = sol - 285
+        Rectangle4.X = sol
+        Rectangle4.Y = ust
+        e.Graphics.DrawString("Toplam: ", fontsutunadi, Brushes.Black, Rectangle4, fmt)
         e.Graphics.DrawRectangle(Pens.Black, Rectangle4)
-        ust = ust + 120
-        Rectangle5.X = ust
-        Rectangle5.Y = wpic
-        e.Graphics.DrawString(gelir2 & " TL", fontb, Brushes.Black, Rectangle5, fmt)
+        sol = sol + 120
+        Rectangle5.X = sol
+        Rectangle5.Y = ust
+        e.Graphics.DrawString(toplam & " TL", fontsutunadi, Brushes.Black, Rectangle5, fmt)
         e.Graphics.DrawRectangle(Pens.Black, Rectangle5)
         ' Counters are reset after the last page because the preview renders the document first
         ' and printing from the dialog runs PrintPage again from the top.
         sira = 1
         satir = 1
         dgsatirno = 0
-        font8b.Dispose() : fontb.Dispose() : font8.Dispose() : fmt.Dispose()
+        fontbaslik.Dispose() : fontsutunadi.Dispose() : fontsatir.Dispose() : fmt.Dispose()
     End Sub
 End Class
