@@ -157,42 +157,42 @@ Public Class frmalacaklistesi
         'tablonun ilk kısmı -------------------------------------
         Dim y As Integer = 70
         Dim x As Integer = 15
-        Dim xarti As Integer = 18 ' kutuların yüksekliği
+        Dim yukseklik As Integer = 18 ' kutuların yüksekliği
         Dim yAsilarti As Integer = 18 ' y aşağı doğru olması için her defada 18 artış olması gerekiyor 
 
-        Dim myRectSIRA As New Rectangle(x, y, 40, xarti)
+        Dim myRectSIRA As New Rectangle(x, y, 40, yukseklik)
         e.Graphics.DrawString("Sıra", myfont2, Brushes.Black, myRectSIRA, MyStringFormat)
         e.Graphics.DrawRectangle(Pens.Black, myRectSIRA)
         x = x + 40
 
-        Dim myRectİSİM As New Rectangle(x, y, 180, xarti)
+        Dim myRectİSİM As New Rectangle(x, y, 180, yukseklik)
         e.Graphics.DrawString("Öğrenci Adı Soyadı", myfont2, Brushes.Black, myRectİSİM, MyStringFormat)
         e.Graphics.DrawRectangle(Pens.Black, myRectİSİM)
         x = x + 180
 
-        Dim myRectore As New Rectangle(x, y, 90, xarti)
-        e.Graphics.DrawString("Sınıfı", myfont2, Brushes.Black, myRectore, MyStringFormat)
-        e.Graphics.DrawRectangle(Pens.Black, myRectore)
+        Dim myRectSINIF As New Rectangle(x, y, 90, yukseklik)
+        e.Graphics.DrawString("Sınıfı", myfont2, Brushes.Black, myRectSINIF, MyStringFormat)
+        e.Graphics.DrawRectangle(Pens.Black, myRectSINIF)
         x = x + 90
 
-        Dim myRecttel As New Rectangle(x, y, 120, xarti)
+        Dim myRecttel As New Rectangle(x, y, 120, yukseklik)
         e.Graphics.DrawString("Öğrenci Tel.", myfont2, Brushes.Black, myRecttel, MyStringFormat)
         e.Graphics.DrawRectangle(Pens.Black, myRecttel)
         x = x + 120
 
-        Dim MyReeVELI As New Rectangle(x, y, 165, xarti)
-        e.Graphics.DrawString("Velisi", myfont2, Brushes.Black, MyReeVELI, MyStringFormat)
-        e.Graphics.DrawRectangle(Pens.Black, MyReeVELI)
+        Dim myRectVELI As New Rectangle(x, y, 165, yukseklik)
+        e.Graphics.DrawString("Velisi", myfont2, Brushes.Black, myRectVELI, MyStringFormat)
+        e.Graphics.DrawRectangle(Pens.Black, myRectVELI)
         x = x + 165
 
-        Dim MyReeVELITEL As New Rectangle(x, y, 120, xarti)
-        e.Graphics.DrawString("Veli Tel.", myfont2, Brushes.Black, MyReeVELITEL, MyStringFormat)
-        e.Graphics.DrawRectangle(Pens.Black, MyReeVELITEL)
+        Dim myRectVELITEL As New Rectangle(x, y, 120, yukseklik)
+        e.Graphics.DrawString("Veli Tel.", myfont2, Brushes.Black, myRectVELITEL, MyStringFormat)
+        e.Graphics.DrawRectangle(Pens.Black, myRectVELITEL)
         x = x + 120
 
-        Dim myReeALACAK As New Rectangle(x, y, 80, xarti)
-        e.Graphics.DrawString("Alacak", myfont2, Brushes.Black, myReeALACAK, MyStringFormat)
-        e.Graphics.DrawRectangle(Pens.Black, myReeALACAK)
+        Dim myRectALACAK As New Rectangle(x, y, 80, yukseklik)
+        e.Graphics.DrawString("Alacak", myfont2, Brushes.Black, myRectALACAK, MyStringFormat)
+        e.Graphics.DrawRectangle(Pens.Black, myRectALACAK)
         x = x + 80
         ' ------------------------------
         y = y + yAsilarti
@@ -221,11 +221,11 @@ Public Class frmalacaklistesi
                 x = x + 180
 
                 'Sınıfı---------------------
-                myRectore.X = x
-                myRectore.Y = y
+                myRectSINIF.X = x
+                myRectSINIF.Y = y
 
-                e.Graphics.DrawString(DataGridView3.Rows(sayac).Cells(6).Value.ToString, myfont4, Brushes.Black, myRectore, MyStringFormat)
-                e.Graphics.DrawRectangle(Pens.Black, myRectore)
+                e.Graphics.DrawString(DataGridView3.Rows(sayac).Cells(6).Value.ToString, myfont4, Brushes.Black, myRectSINIF, MyStringFormat)
+                e.Graphics.DrawRectangle(Pens.Black, myRectSINIF)
                 x = x + 90
 
                 ' Öğrenci Tel---------------------
@@ -236,26 +236,26 @@ Public Class frmalacaklistesi
                 e.Graphics.DrawRectangle(Pens.Black, myRecttel)
                 x = x + 120
                 'Veli İsmi
-                MyReeVELI.X = x
-                MyReeVELI.Y = y
+                myRectVELI.X = x
+                myRectVELI.Y = y
 
-                e.Graphics.DrawString(DataGridView3.Rows(sayac).Cells(5).Value.ToString, myfont4, Brushes.Black, MyReeVELI, MyStringFormat)
-                e.Graphics.DrawRectangle(Pens.Black, MyReeVELI)
+                e.Graphics.DrawString(DataGridView3.Rows(sayac).Cells(5).Value.ToString, myfont4, Brushes.Black, myRectVELI, MyStringFormat)
+                e.Graphics.DrawRectangle(Pens.Black, myRectVELI)
                 x = x + 165
                 'Veli Tel---------------------
-                MyReeVELITEL.X = x
-                MyReeVELITEL.Y = y
+                myRectVELITEL.X = x
+                myRectVELITEL.Y = y
 
-                e.Graphics.DrawString(DataGridView3.Rows(sayac).Cells(3).Value.ToString, myfont4, Brushes.Black, MyReeVELITEL, MyStringFormat)
-                e.Graphics.DrawRectangle(Pens.Black, MyReeVELITEL)
+                e.Graphics.DrawString(DataGridView3.Rows(sayac).Cells(3).Value.ToString, myfont4, Brushes.Black, myRectVELITEL, MyStringFormat)
+                e.Graphics.DrawRectangle(Pens.Black, myRectVELITEL)
                 x = x + 120
 
                 ' ALACAK KUTUSU---------------------
-                myReeALACAK.X = x
-                myReeALACAK.Y = y
+                myRectALACAK.X = x
+                myRectALACAK.Y = y
 
-                e.Graphics.DrawString(DataGridView3.Rows(sayac).Cells(4).Value.ToString, myfont4, Brushes.Black, myReeALACAK, MyStringFormat)
-                e.Graphics.DrawRectangle(Pens.Black, myReeALACAK)
+                e.Graphics.DrawString(DataGridView3.Rows(sayac).Cells(4).Value.ToString, myfont4, Brushes.Black, myRectALACAK, MyStringFormat)
+                e.Graphics.DrawRectangle(Pens.Black, myRectALACAK)
                 x = x + 80
                 ' ----------------
                 ' GRID SATIR KONTROLÜ KISMI-------------------------------------
@@ -287,16 +287,16 @@ Public Class frmalacaklistesi
         ' gives 610, the left edge of the Veli Tel column, so the total sits under Veli Tel and
         ' Alacak.
         x = x - 200
-        MyReeVELITEL.X = x
-        MyReeVELITEL.Y = y
-        e.Graphics.DrawString("Toplam: ", myfont2, Brushes.Black, MyReeVELITEL, MyStringFormat)
-        e.Graphics.DrawRectangle(Pens.Black, MyReeVELITEL)
+        myRectVELITEL.X = x
+        myRectVELITEL.Y = y
+        e.Graphics.DrawString("Toplam: ", myfont2, Brushes.Black, myRectVELITEL, MyStringFormat)
+        e.Graphics.DrawRectangle(Pens.Black, myRectVELITEL)
         x = x + 120
 
-        myReeALACAK.X = x
-        myReeALACAK.Y = y
-        e.Graphics.DrawString(toplam & " TL", myfont2, Brushes.Black, myReeALACAK, MyStringFormat)
-        e.Graphics.DrawRectangle(Pens.Black, myReeALACAK)
+        myRectALACAK.X = x
+        myRectALACAK.Y = y
+        e.Graphics.DrawString(toplam & " TL", myfont2, Brushes.Black, myRectALACAK, MyStringFormat)
+        e.Graphics.DrawRectangle(Pens.Black, myRectALACAK)
 
         ' Reset so that a second drawing from the preview starts again from the first row.
         sira = 1
