@@ -46,7 +46,7 @@ Partial Class frmkasa
         Me.CheckBox1 = New System.Windows.Forms.CheckBox
         Me.btnbugun = New System.Windows.Forms.Button
         Me.Label6 = New System.Windows.Forms.Label
-        Me.btndersleriyazdir = New System.Windows.Forms.Button
+        Me.btnyazdir = New System.Windows.Forms.Button
         Me.DataGridView2 = New System.Windows.Forms.DataGridView
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -260,7 +260,7 @@ Partial Class frmkasa
         Me.Panel5.Controls.Add(Me.CheckBox1)
         Me.Panel5.Controls.Add(Me.btnbugun)
         Me.Panel5.Controls.Add(Me.Label6)
-        Me.Panel5.Controls.Add(Me.btndersleriyazdir)
+        Me.Panel5.Controls.Add(Me.btnyazdir)
         Me.Panel5.Controls.Add(Me.Label3)
         Me.Panel5.Controls.Add(Me.DateTimePicker3)
         Me.Panel5.Controls.Add(Me.DateTimePicker2)
@@ -314,20 +314,20 @@ Partial Class frmkasa
         Me.Label6.Text = "Kasa Bitiş Tarihi"
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'btndersleriyazdir
+        'btnyazdir
         '
-        Me.btndersleriyazdir.BackColor = System.Drawing.Color.PeachPuff
-        Me.btndersleriyazdir.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btndersleriyazdir.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.btndersleriyazdir.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.btndersleriyazdir.Image = My.Resources.Resources.print_32x32
-        Me.btndersleriyazdir.ImageAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.btndersleriyazdir.Location = New System.Drawing.Point(463, 2)
-        Me.btndersleriyazdir.Name = "btndersleriyazdir"
-        Me.btndersleriyazdir.Size = New System.Drawing.Size(71, 41)
-        Me.btndersleriyazdir.TabIndex = 42
-        Me.btndersleriyazdir.TextAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.btndersleriyazdir.UseVisualStyleBackColor = False
+        Me.btnyazdir.BackColor = System.Drawing.Color.PeachPuff
+        Me.btnyazdir.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnyazdir.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnyazdir.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.btnyazdir.Image = My.Resources.Resources.print_32x32
+        Me.btnyazdir.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.btnyazdir.Location = New System.Drawing.Point(463, 2)
+        Me.btnyazdir.Name = "btnyazdir"
+        Me.btnyazdir.Size = New System.Drawing.Size(71, 41)
+        Me.btnyazdir.TabIndex = 42
+        Me.btnyazdir.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.btnyazdir.UseVisualStyleBackColor = False
         '
         'DataGridView2
         '
@@ -578,7 +578,7 @@ Partial Class frmkasa
     Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column4 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents btndersleriyazdir As System.Windows.Forms.Button
+    Friend WithEvents btnyazdir As System.Windows.Forms.Button
     Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
     Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
     Friend WithEvents btnbugun As System.Windows.Forms.Button

@@ -325,7 +325,7 @@ Public Class frmkasa
         End If
         DataGridView2.CurrentRow.Selected = False
     End Sub
-    Private Sub btndersleriyazdir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndersleriyazdir.Click
+    Private Sub btnyazdir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnyazdir.Click
         sira = 1
         satir = 1
         dgsatirno = 0
@@ -360,20 +360,20 @@ Public Class frmkasa
         e.Graphics.DrawString("İşlem Tarihi", fontsutunadi, Brushes.Black, rtarih, format)
         e.Graphics.DrawRectangle(Pens.Black, rtarih)
         sutunyeri += 100
-        Dim risim As New Rectangle(sutunyeri, yerimiz, 90, satirboyutu)
-        e.Graphics.DrawString("İşlem Tipi", fontsutunadi, Brushes.Black, risim, format)
-        e.Graphics.DrawRectangle(Pens.Black, risim)
+        Dim rislemtipi As New Rectangle(sutunyeri, yerimiz, 90, satirboyutu)
+        e.Graphics.DrawString("İşlem Tipi", fontsutunadi, Brushes.Black, rislemtipi, format)
+        e.Graphics.DrawRectangle(Pens.Black, rislemtipi)
         sutunyeri += 90
-        Dim rkonu As New Rectangle(sutunyeri, yerimiz, 90, satirboyutu)
-        e.Graphics.DrawString("İşlem Tutarı", fontsutunadi, Brushes.Black, rkonu, format)
-        e.Graphics.DrawRectangle(Pens.Black, rkonu)
+        Dim rtutar As New Rectangle(sutunyeri, yerimiz, 90, satirboyutu)
+        e.Graphics.DrawString("İşlem Tutarı", fontsutunadi, Brushes.Black, rtutar, format)
+        e.Graphics.DrawRectangle(Pens.Black, rtutar)
         sutunyeri += 90
         format.Alignment = StringAlignment.Near
         ' The columns 40 + 100 + 90 + 90 + 450 start at x = 30, so the table's right edge is at
         ' 800.
-        Dim rminik As New Rectangle(sutunyeri, yerimiz, 450, satirboyutu)
-        e.Graphics.DrawString(" Açıklama", fontsutunadi, Brushes.Black, rminik, format)
-        e.Graphics.DrawRectangle(Pens.Black, rminik)
+        Dim raciklama As New Rectangle(sutunyeri, yerimiz, 450, satirboyutu)
+        e.Graphics.DrawString(" Açıklama", fontsutunadi, Brushes.Black, raciklama, format)
+        e.Graphics.DrawRectangle(Pens.Black, raciklama)
         sutunyeri += 450
         yerimiz += satirboyutu
         ' PrintPage runs once per page, so row position, running number and line count live in the
@@ -394,25 +394,25 @@ Public Class frmkasa
             e.Graphics.DrawRectangle(Pens.Black, rtarih)
             e.Graphics.DrawString(DataGridView2.Rows.Item(dgsatirno).Cells(1).Value.ToString, fontsatir, Brushes.Black, rtarih, format)
             sutunyeri += 100
-            risim.X = sutunyeri
-            risim.Y = yerimiz
-            e.Graphics.DrawRectangle(Pens.Black, risim)
+            rislemtipi.X = sutunyeri
+            rislemtipi.Y = yerimiz
+            e.Graphics.DrawRectangle(Pens.Black, rislemtipi)
             If DataGridView2.Rows.Item(dgsatirno).Cells(2).Value.ToString = "GİRİŞ" Then
-                e.Graphics.DrawString(DataGridView2.Rows.Item(dgsatirno).Cells(2).Value.ToString, fontgiris, Brushes.Black, risim, format)
+                e.Graphics.DrawString(DataGridView2.Rows.Item(dgsatirno).Cells(2).Value.ToString, fontgiris, Brushes.Black, rislemtipi, format)
             Else
-                e.Graphics.DrawString(DataGridView2.Rows.Item(dgsatirno).Cells(2).Value.ToString, fontsatir, Brushes.Black, risim, format)
+                e.Graphics.DrawString(DataGridView2.Rows.Item(dgsatirno).Cells(2).Value.ToString, fontsatir, Brushes.Black, rislemtipi, format)
             End If
             sutunyeri += 90
-            rkonu.X = sutunyeri
-            rkonu.Y = yerimiz
-            e.Graphics.DrawRectangle(Pens.Black, rkonu)
-            e.Graphics.DrawString(DataGridView2.Rows.Item(dgsatirno).Cells(3).Value.ToString, fontsatir, Brushes.Black, rkonu, format)
+            rtutar.X = sutunyeri
+            rtutar.Y = yerimiz
+            e.Graphics.DrawRectangle(Pens.Black, rtutar)
+            e.Graphics.DrawString(DataGridView2.Rows.Item(dgsatirno).Cells(3).Value.ToString, fontsatir, Brushes.Black, rtutar, format)
             sutunyeri += 90
             format.Alignment = StringAlignment.Near
-            rminik.X = sutunyeri
-            rminik.Y = yerimiz
-            e.Graphics.DrawRectangle(Pens.Black, rminik)
-            e.Graphics.DrawString(" " & DataGridView2.Rows.Item(dgsatirno).Cells(4).Value.ToString, fontsatir, Brushes.Black, rminik, format)
+            raciklama.X = sutunyeri
+            raciklama.Y = yerimiz
+            e.Graphics.DrawRectangle(Pens.Black, raciklama)
+            e.Graphics.DrawString(" " & DataGridView2.Rows.Item(dgsatirno).Cells(4).Value.ToString, fontsatir, Brushes.Black, raciklama, format)
 
             sutunyeri += 450
             sira += 1

@@ -85,7 +85,7 @@ Public Class BaskiTests
                    Assert.True(Basili("37,5 TL", New Font("Arial", 10, FontStyle.Bold), toplam))
                    Calistir(Sayilar & "insert into tblkasa (alntarih,alnislemtipi,alntutar,alnaciklama) select '" & Today.ToShortDateString() & "','GİRİŞ',10,'SATIŞ' from n")
                    App.Forms.Form1.KasaToolStripMenuItem.PerformClick()
-                   App.Forms.frmkasa.btndersleriyazdir.PerformClick()
+                   App.Forms.frmkasa.btnyazdir.PerformClick()
                    Assert.Equal("ÖNİZLEME: 2 sayfa", Onizleme())
                End Sub)
     End Sub
