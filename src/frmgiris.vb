@@ -182,14 +182,14 @@ Public Class frmgiris
     End Sub
 
     Private Sub txtkuladi_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtkuladi.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             txtkulsifre.Select()
         End If
     End Sub
 
 
     Private Sub txtkulsifre_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtkulsifre.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             btngiris.PerformClick()
         End If
     End Sub

@@ -199,10 +199,10 @@ Public Class frmkasa
     End Sub
 
     Private Sub txttutar_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txttutar.KeyPress
-        If Asc(e.KeyChar) <> 8 Then
+        If Asc(e.KeyChar) <> Keys.Back Then
             If Asc(e.KeyChar) <> 44 Then
                 ' e.Handled is still False here, so this compares IsDigit with False. It blocks
-                ' every key except digits, Backspace (8) and comma (44). Enter is blocked too but
+                ' every key except digits, Backspace and comma (44). Enter is blocked too but
                 ' still moves the focus below.
                 If e.Handled = Char.IsDigit(e.KeyChar) Then
                     e.Handled = True

@@ -222,16 +222,16 @@ Partial Public Class frmogrenci
     End Sub
 
     Private Sub txtogretmene_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtogretmene.KeyPress
-        If Asc(e.KeyChar) <> 8 Then
+        If Asc(e.KeyChar) <> Keys.Back Then
             ' e.Handled starts False, so this test is true for any non-digit, which is then
-            ' blocked. Digits and backspace (8) still reach the box.
+            ' blocked. Digits and backspace still reach the box.
             If e.Handled = (Char.IsDigit(e.KeyChar)) Then
                 e.Handled = True
             End If
         End If
-        ' Enter (13) is a non-digit, so it was just suppressed above. It acts as a shortcut for
+        ' Enter is a non-digit, so it was just suppressed above. It acts as a shortcut for
         ' adding the lesson instead.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             btnyeniders.PerformClick()
         End If
     End Sub

@@ -9,15 +9,15 @@ Partial Public Class frmogrenci
     End Sub
 
     Private Sub txtdersucreti_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtdersucreti.KeyPress
-        If Asc(e.KeyChar) <> 8 Then
+        If Asc(e.KeyChar) <> Keys.Back Then
             ' e.Handled starts as False, so this comparison is true exactly when the key is not a
-            ' digit. Every other key except backspace (8) is then swallowed, and the box keeps
+            ' digit. Every other key except backspace is then swallowed, and the box keeps
             ' only digits.
             If e.Handled = Char.IsDigit(e.KeyChar) Then
                 e.Handled = True
             End If
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             txtogretmene.Select()
         End If
     End Sub
@@ -208,7 +208,7 @@ Partial Public Class frmogrenci
             e.Handled = True
         End If
 
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             txtsoyadi.Select()
         End If
     End Sub
@@ -225,7 +225,7 @@ Partial Public Class frmogrenci
         End If
         ' Enter moves through the fields in entry order, and here it also presets the class to
         ' "1.SINIF".
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             cmbsinifi.Text = "1.SINIF"
             cmbsinifi.Select()
         End If
@@ -237,7 +237,7 @@ Partial Public Class frmogrenci
     End Sub
 
     Private Sub cmbsinifi_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmbsinifi.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             txttelefonu.Select()
         End If
     End Sub
@@ -247,13 +247,13 @@ Partial Public Class frmogrenci
     End Sub
 
     Private Sub txttelefonu_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txttelefonu.KeyPress
-        If Asc(e.KeyChar) <> 8 Then
+        If Asc(e.KeyChar) <> Keys.Back Then
             If e.Handled = Char.IsDigit(e.KeyChar) Then
                 e.Handled = True
             End If
 
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             txtvelisi.Select()
         End If
 
@@ -264,13 +264,13 @@ Partial Public Class frmogrenci
     End Sub
 
     Private Sub txtvelitelefonu_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtvelitelefonu.KeyPress
-        If Asc(e.KeyChar) <> 8 Then
+        If Asc(e.KeyChar) <> Keys.Back Then
             If e.Handled = Char.IsDigit(e.KeyChar) Then
                 e.Handled = True
             End If
 
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             txtadresi.Select()
         End If
     End Sub
@@ -301,7 +301,7 @@ Partial Public Class frmogrenci
     End Sub
 
     Private Sub txtodemetutari_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtodemetutari.KeyPress
-        If Asc(e.KeyChar) <> 8 Then
+        If Asc(e.KeyChar) <> Keys.Back Then
             ' Comma (44) is let through as well, so the payment amount can carry a decimal part.
             ' The other boxes with this filter accept digits only.
             If Asc(e.KeyChar) <> 44 Then
@@ -310,7 +310,7 @@ Partial Public Class frmogrenci
                 End If
             End If
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             txtaciklama.Select()
         End If
 
@@ -592,7 +592,7 @@ Partial Public Class frmogrenci
             e.Handled = True
         End If
 
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             txtvelitelefonu.Select()
         End If
 

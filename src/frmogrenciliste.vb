@@ -393,10 +393,10 @@ Public Class frmogrenciliste
     End Sub
 
     Private Sub txttel_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txttel.KeyPress
-        ' 8 is backspace, which is always let through.
-        If Asc(e.KeyChar) <> 8 Then
+        ' Backspace is always let through.
+        If Asc(e.KeyChar) <> Keys.Back Then
             ' e.Handled starts False, so this comparison holds exactly when the key is not a
-            ' digit. Every non-digit other than backspace (8) is swallowed.
+            ' digit. Every non-digit other than backspace is swallowed.
             If e.Handled = Char.IsDigit(e.KeyChar) Then
                 e.Handled = True
             End If
@@ -437,7 +437,7 @@ Public Class frmogrenciliste
     End Sub
 
     Private Sub txtvelitel_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtvelitel.KeyPress
-        If Asc(e.KeyChar) <> 8 Then
+        If Asc(e.KeyChar) <> Keys.Back Then
             If e.Handled = Char.IsDigit(e.KeyChar) Then
                 e.Handled = True
             End If

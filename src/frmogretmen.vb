@@ -275,13 +275,13 @@ Public Class frmogretmen
     End Sub
 
     Private Sub txttelefonu_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txttelefonu.KeyPress
-        ' Digits and backspace (8) only.
-        If Asc(e.KeyChar) <> 8 And Not Char.IsDigit(e.KeyChar) Then e.Handled = True
+        ' Digits and backspace only.
+        If Asc(e.KeyChar) <> Keys.Back And Not Char.IsDigit(e.KeyChar) Then e.Handled = True
     End Sub
 
     Private Sub txtodemetutari_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtodemetutari.KeyPress
-        ' Digits, backspace (8) and the decimal comma (44) only.
-        If Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 44 And Not Char.IsDigit(e.KeyChar) Then e.Handled = True
+        ' Digits, backspace and the decimal comma (44) only.
+        If Asc(e.KeyChar) <> Keys.Back And Asc(e.KeyChar) <> 44 And Not Char.IsDigit(e.KeyChar) Then e.Handled = True
     End Sub
 
     Private Sub bilgi_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtadi.TextChanged, txtsoyadi.TextChanged, txttelefonu.TextChanged, cmbbransi.TextChanged
