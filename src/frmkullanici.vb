@@ -4,7 +4,6 @@ Public Class frmkullanici
     Dim conn As New OleDbConnection
     Dim dr As OleDbDataReader
     Dim sifreislemleri As New OleDbCommand
-    Dim kullaniciadi As String = ""
     Dim kullanicisifresi As String = ""
 
     Private Sub frmkullanici_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
