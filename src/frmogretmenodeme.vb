@@ -30,8 +30,6 @@ Public Class frmogretmenodeme
         Dim odenen As Double = 0
         Dim hakedis As Double = 0
         For sayac = 0 To DataGridView3.RowCount - 1
-            hakedis = 0
-            odenen = 0
             ' OLE DB parameters are positional, so the "?" name is ignored and only the order
             ' counts.
             cmd1.CommandText = "select sum(alnogretmene) as toplam from tblalinandersler where alnogretmenid=?"
